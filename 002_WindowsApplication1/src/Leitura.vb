@@ -1,0 +1,7 @@
+''' <summary>
+''' Plain data holder; both fields start as Nothing and nothing checks them.
+''' </summary>
+Public Class Leitura
+    Public a As Array
+    Public Valor As String
+End Class

@@ -1,0 +1,615 @@
+Partial Public Class frmUTRConfig
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+    Friend WithEvents cmbVersaoHardwareConnFlex As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbEntradaDigitalConnflex1 As System.Windows.Forms.ComboBox
+    Friend WithEvents numNumeroDePulsosConnFlex As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numLitrosPorPulsonConnFlex As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbUnidadeEngConnFlex6 As System.Windows.Forms.ComboBox
+    Friend WithEvents numFEConnFlex6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbUnidadeEngConnFlex5 As System.Windows.Forms.ComboBox
+    Friend WithEvents numFEConnFlex5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbUnidadeEngConnFlex4 As System.Windows.Forms.ComboBox
+    Friend WithEvents numFEConnFlex4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbUnidadeEngConnFlex3 As System.Windows.Forms.ComboBox
+    Friend WithEvents numFEConnFlex3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numDesligaConnFlex8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numLigaConnFlex8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbTipoDeControleConnFlex8 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbVariavelControleConnFlex8 As System.Windows.Forms.ComboBox
+    Friend WithEvents numDesligaConnFlex7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numLigaConnFlex7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbTipoDeControleConnFlex7 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbVariavelControleConnFlex7 As System.Windows.Forms.ComboBox
+    Friend WithEvents numDesligaConnFlex6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numLigaConnFlex6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbTipoDeControleConnFlex6 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbVariavelControleConnFlex6 As System.Windows.Forms.ComboBox
+    Friend WithEvents numDesligaConnFlex5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numLigaConnFlex5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbTipoDeControleConnFlex5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbVariavelControleConnFlex5 As System.Windows.Forms.ComboBox
+    Friend WithEvents numDesligaConnFlex4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numLigaConnFlex4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numDesligaConnFlex3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numLigaConnFlex3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numDesligaConnFlex2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numLigaConnFlex2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numDesligaConnFlex1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numLigaConnFlex1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbTipoDeControleConnFlex4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTipoDeControleConnFlex3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTipoDeControleConnFlex2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTipoDeControleConnFlex1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbVariavelControleConnFlex1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbVariavelControleConnFlex4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbVariavelControleConnFlex2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbVariavelControleConnFlex3 As System.Windows.Forms.ComboBox
+    Friend WithEvents numDesligaGMS8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numDesligaGMS7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbVarControleGSM8 As System.Windows.Forms.ComboBox
+    Friend WithEvents numLigaGSM8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbVarControleGSM7 As System.Windows.Forms.ComboBox
+    Friend WithEvents numLigaGSM7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numDesligaGMS6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbVarControleGSM6 As System.Windows.Forms.ComboBox
+    Friend WithEvents numLigaGSM6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numDesligaGMS5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbVarControleGSM5 As System.Windows.Forms.ComboBox
+    Friend WithEvents numLigaGSM5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numDesligaGMS4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbVarControleGSM4 As System.Windows.Forms.ComboBox
+    Friend WithEvents numLigaGSM4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numDesligaGMS3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbVarControleGSM3 As System.Windows.Forms.ComboBox
+    Friend WithEvents numLigaGSM3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numDesligaGMS2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbVarControleGSM2 As System.Windows.Forms.ComboBox
+    Friend WithEvents numLigaGSM2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numDesligaGMS1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbVarControleGSM1 As System.Windows.Forms.ComboBox
+    Friend WithEvents numLigaGSM1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numGanhoProporcionalConnFlex1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numGanhoDerivativo1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numGanhoIntegralConnFlex1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbTipoControleAnConnFlex1 As System.Windows.Forms.ComboBox
+    Friend WithEvents numGanhoProporcionalConnFlex2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numGanhoDerivativo2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numGanhoIntegralConnFlex2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbTipoControleAnConnFlex2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTipoControleGSM8 As System.Windows.Forms.ComboBox
+    ''' <summary>
+    ''' This group is switched as a whole by the hardware version handler and is never toggled per
+    ''' control.
+    ''' </summary>
+    Friend WithEvents grpSaidasAnalogicas As System.Windows.Forms.GroupBox
+#End Region
+
+    Private Sub cmbTipoControleGSM8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoControleGSM8.SelectedIndexChanged
+        ' This follows the same pattern as the ConnFlex output handlers. Only the variable combo
+        ' comes back on here, and the setpoints wait for cmbVarControleGSM8's handler. That
+        ' handler also treats index 7 as locking, not just index 0.
+        If cmbTipoControleGSM8.Text = "ON-OFF" Then
+            cmbVarControleGSM8.Enabled = True
+        Else
+            cmbVarControleGSM8.Enabled = False
+            numLigaGSM8.Enabled = False
+            numDesligaGMS8.Enabled = False
+        End If
+    End Sub
+
+#Region "Cosméticos da tela"
+    Private Sub cmbVersaoHardwareConnFlex_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbVersaoHardwareConnFlex.SelectedIndexChanged
+        ' The comparison is an exact, case-sensitive match on the displayed text. Any other text,
+        ' including an empty one, takes the Else branch: FE 3 to 6 and their units lock and the
+        ' analogue outputs group unlocks. The two halves are exact mirrors, so a control added to
+        ' one branch needs the opposite value in the other.
+        If cmbVersaoHardwareConnFlex.Text = "H1" Then
+            numFEConnFlex3.Enabled = True
+            numFEConnFlex4.Enabled = True
+            numFEConnFlex5.Enabled = True
+            numFEConnFlex6.Enabled = True
+            cmbUnidadeEngConnFlex3.Enabled = True
+            cmbUnidadeEngConnFlex4.Enabled = True
+            cmbUnidadeEngConnFlex5.Enabled = True
+            cmbUnidadeEngConnFlex6.Enabled = True
+            ' Disabling the group disables every control inside it. Each child keeps its own
+            ' Enabled value, which takes effect again once the group is re-enabled. So the
+            ' settings made by the analogue control handlers survive a switch to H1 and back.
+            grpSaidasAnalogicas.Enabled = False
+        Else
+            numFEConnFlex3.Enabled = False
+            numFEConnFlex4.Enabled = False
+            numFEConnFlex5.Enabled = False
+            numFEConnFlex6.Enabled = False
+            cmbUnidadeEngConnFlex3.Enabled = False
+            cmbUnidadeEngConnFlex4.Enabled = False
+            cmbUnidadeEngConnFlex5.Enabled = False
+            cmbUnidadeEngConnFlex6.Enabled = False
+            grpSaidasAnalogicas.Enabled = True
+        End If
+
+    End Sub
+
+    Private Sub cmbEntradaDigitalConnflex1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbEntradaDigitalConnflex1.SelectedIndexChanged
+        ' The text must match the item exactly, including the accent and case. Any other choice,
+        ' or none, locks both pulse fields.
+        If cmbEntradaDigitalConnflex1.Text = "Cálculo de vazão" Then
+            numLitrosPorPulsonConnFlex.Enabled = True
+            numNumeroDePulsosConnFlex.Enabled = True
+        Else
+            numLitrosPorPulsonConnFlex.Enabled = False
+            numNumeroDePulsosConnFlex.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub cmbTipoDeControleConnFlex1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoDeControleConnFlex1.SelectedIndexChanged
+        ' The ON-OFF branch enables only the variable combo and leaves the setpoints as they are.
+        ' They are turned back on only by cmbVariavelControleConnFlex1's handler. That handler
+        ' runs only when its index actually changes, so returning to ON-OFF with the same variable
+        ' still selected leaves both setpoints disabled.
+        If cmbTipoDeControleConnFlex1.Text = "ON-OFF" Then
+            cmbVariavelControleConnFlex1.Enabled = True
+        Else
+            ' Leaving ON-OFF locks the setpoints together with the variable combo. A stale
+            ' variable choice therefore cannot keep them editable.
+            cmbVariavelControleConnFlex1.Enabled = False
+            numLigaConnFlex1.Enabled = False
+            numDesligaConnFlex1.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This matches output 1. The ON-OFF text test and the handler for the paired variable combo
+    ''' must agree on which controls end up enabled.
+    ''' </summary>
+    Private Sub cmbTipoDeControleConnFlex2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoDeControleConnFlex2.SelectedIndexChanged
+        If cmbTipoDeControleConnFlex2.Text = "ON-OFF" Then
+            cmbVariavelControleConnFlex2.Enabled = True
+        Else
+            cmbVariavelControleConnFlex2.Enabled = False
+            numLigaConnFlex2.Enabled = False
+            numDesligaConnFlex2.Enabled = False
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' This handler is wired to cmbTipoDeControleConnFlex3 through its Handles clause, despite the
+    ''' method name. Renaming the method does not affect the wiring.
+    ''' </summary>
+    Private Sub cmbTipoDeControleFlex3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoDeControleConnFlex3.SelectedIndexChanged
+        If cmbTipoDeControleConnFlex3.Text = "ON-OFF" Then
+            cmbVariavelControleConnFlex3.Enabled = True
+        Else
+            cmbVariavelControleConnFlex3.Enabled = False
+            numLigaConnFlex3.Enabled = False
+            numDesligaConnFlex3.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub cmbTipoDeControleConnFlex4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoDeControleConnFlex4.SelectedIndexChanged
+        If cmbTipoDeControleConnFlex4.Text = "ON-OFF" Then
+            cmbVariavelControleConnFlex4.Enabled = True
+        Else
+            cmbVariavelControleConnFlex4.Enabled = False
+            numLigaConnFlex4.Enabled = False
+            numDesligaConnFlex4.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub cmbTipoDeControleConnFlex5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoDeControleConnFlex5.SelectedIndexChanged
+        If cmbTipoDeControleConnFlex5.Text = "ON-OFF" Then
+            cmbVariavelControleConnFlex5.Enabled = True
+        Else
+            cmbVariavelControleConnFlex5.Enabled = False
+            numLigaConnFlex5.Enabled = False
+            numDesligaConnFlex5.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub cmbTipoDeControleConnFlex6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoDeControleConnFlex6.SelectedIndexChanged
+        If cmbTipoDeControleConnFlex6.Text = "ON-OFF" Then
+            cmbVariavelControleConnFlex6.Enabled = True
+        Else
+            cmbVariavelControleConnFlex6.Enabled = False
+            numLigaConnFlex6.Enabled = False
+            numDesligaConnFlex6.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub cmbTipoDeControleConnFlex7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoDeControleConnFlex7.SelectedIndexChanged
+        If cmbTipoDeControleConnFlex7.Text = "ON-OFF" Then
+            cmbVariavelControleConnFlex7.Enabled = True
+        Else
+            cmbVariavelControleConnFlex7.Enabled = False
+            numLigaConnFlex7.Enabled = False
+            numDesligaConnFlex7.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub cmbTipoDeControleConnFlex8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoDeControleConnFlex8.SelectedIndexChanged
+        If cmbTipoDeControleConnFlex8.Text = "ON-OFF" Then
+            cmbVariavelControleConnFlex8.Enabled = True
+        Else
+            cmbVariavelControleConnFlex8.Enabled = False
+            numLigaConnFlex8.Enabled = False
+            numDesligaConnFlex8.Enabled = False
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Both analogue channels use the same rule. Change them together.
+    ''' </summary>
+    Private Sub cmbTipoControleAnConnFlex1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoControleAnConnFlex1.SelectedIndexChanged
+        ' Only the exact text "Via rede" locks the three gains. Every other value, including an
+        ' empty selection, unlocks them.
+        If cmbTipoControleAnConnFlex1.Text = "Via rede" Then
+            numGanhoProporcionalConnFlex1.Enabled = False
+            numGanhoIntegralConnFlex1.Enabled = False
+            numGanhoDerivativo1.Enabled = False
+        Else
+            numGanhoProporcionalConnFlex1.Enabled = True
+            numGanhoIntegralConnFlex1.Enabled = True
+            numGanhoDerivativo1.Enabled = True
+        End If
+
+    End Sub
+
+    Private Sub cmbTipoControleAnConnFlex2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoControleAnConnFlex2.SelectedIndexChanged
+        If cmbTipoControleAnConnFlex2.Text = "Via rede" Then
+            numGanhoProporcionalConnFlex2.Enabled = False
+            numGanhoIntegralConnFlex2.Enabled = False
+            numGanhoDerivativo2.Enabled = False
+        Else
+            numGanhoProporcionalConnFlex2.Enabled = True
+            numGanhoIntegralConnFlex2.Enabled = True
+            numGanhoDerivativo2.Enabled = True
+        End If
+
+    End Sub
+
+    Private Sub cmbVariavelControleConnFlex1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVariavelControleConnFlex1.SelectedIndexChanged
+        ' Position 0 is the only entry that locks the setpoints, so it must stay first in the item
+        ' list. No selection (-1) falls to the Else branch and enables them.
+        If cmbVariavelControleConnFlex1.SelectedIndex = 0 Then
+            numLigaConnFlex1.Enabled = False
+            numDesligaConnFlex1.Enabled = False
+        Else
+            numLigaConnFlex1.Enabled = True
+            numDesligaConnFlex1.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cmbVariavelControleConnFlex2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVariavelControleConnFlex2.SelectedIndexChanged
+        If cmbVariavelControleConnFlex2.SelectedIndex = 0 Then
+            numLigaConnFlex2.Enabled = False
+            numDesligaConnFlex2.Enabled = False
+        Else
+            numLigaConnFlex2.Enabled = True
+            numDesligaConnFlex2.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cmbVariavelControleConnFlex3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVariavelControleConnFlex3.SelectedIndexChanged
+        If cmbVariavelControleConnFlex3.SelectedIndex = 0 Then
+            numLigaConnFlex3.Enabled = False
+            numDesligaConnFlex3.Enabled = False
+        Else
+            numLigaConnFlex3.Enabled = True
+            numDesligaConnFlex3.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cmbVariavelControleConnFlex4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVariavelControleConnFlex4.SelectedIndexChanged
+        If cmbVariavelControleConnFlex4.SelectedIndex = 0 Then
+            numLigaConnFlex4.Enabled = False
+            numDesligaConnFlex4.Enabled = False
+        Else
+            numLigaConnFlex4.Enabled = True
+            numDesligaConnFlex4.Enabled = True
+        End If
+    End Sub
+
+
+    Private Sub cmbVariavelControleConnFlex5_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVariavelControleConnFlex5.SelectedIndexChanged
+        If cmbVariavelControleConnFlex5.SelectedIndex = 0 Then
+            numLigaConnFlex5.Enabled = False
+            numDesligaConnFlex5.Enabled = False
+        Else
+            numLigaConnFlex5.Enabled = True
+            numDesligaConnFlex5.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cmbVariavelControleConnFlex6_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVariavelControleConnFlex6.SelectedIndexChanged
+        If cmbVariavelControleConnFlex6.SelectedIndex = 0 Then
+            numLigaConnFlex6.Enabled = False
+            numDesligaConnFlex6.Enabled = False
+        Else
+            numLigaConnFlex6.Enabled = True
+            numDesligaConnFlex6.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cmbVariavelControleConnFlex7_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVariavelControleConnFlex7.SelectedIndexChanged
+        If cmbVariavelControleConnFlex7.SelectedIndex = 0 Then
+            numLigaConnFlex7.Enabled = False
+            numDesligaConnFlex7.Enabled = False
+        Else
+            numLigaConnFlex7.Enabled = True
+            numDesligaConnFlex7.Enabled = True
+        End If
+    End Sub
+
+
+    Private Sub cmbVariavelControleConnFlex8_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVariavelControleConnFlex8.SelectedIndexChanged
+        If cmbVariavelControleConnFlex8.SelectedIndex = 0 Then
+            numLigaConnFlex8.Enabled = False
+            numDesligaConnFlex8.Enabled = False
+        Else
+            numLigaConnFlex8.Enabled = True
+            numDesligaConnFlex8.Enabled = True
+        End If
+    End Sub
+
+
+    Private Sub cmbVarControleGSM1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVarControleGSM1.SelectedIndexChanged
+        ' Entries are matched by position, not text: index 0 and index 7 both lock the on and off
+        ' setpoints. Inserting, removing or reordering items in this combo changes which choices
+        ' lock them. With no selection (-1) the Else branch runs and the setpoints are enabled.
+        If cmbVarControleGSM1.SelectedIndex = 0 Or cmbVarControleGSM1.SelectedIndex = 7 Then
+            numLigaGSM1.Enabled = False
+            numDesligaGMS1.Enabled = False
+        Else
+            numLigaGSM1.Enabled = True
+            numDesligaGMS1.Enabled = True
+        End If
+    End Sub
+    Private Sub cmbVarControleGSM2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVarControleGSM2.SelectedIndexChanged
+        If cmbVarControleGSM2.SelectedIndex = 0 Or cmbVarControleGSM2.SelectedIndex = 7 Then
+            numLigaGSM2.Enabled = False
+            numDesligaGMS2.Enabled = False
+        Else
+            numLigaGSM2.Enabled = True
+            numDesligaGMS2.Enabled = True
+        End If
+    End Sub
+    Private Sub cmbVarControleGSM3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVarControleGSM3.SelectedIndexChanged
+        If cmbVarControleGSM3.SelectedIndex = 0 Or cmbVarControleGSM3.SelectedIndex = 7 Then
+            numLigaGSM3.Enabled = False
+            numDesligaGMS3.Enabled = False
+        Else
+            numLigaGSM3.Enabled = True
+            numDesligaGMS3.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cmbVarControleGSM4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVarControleGSM4.SelectedIndexChanged
+        If cmbVarControleGSM4.SelectedIndex = 0 Or cmbVarControleGSM4.SelectedIndex = 7 Then
+            numLigaGSM4.Enabled = False
+            numDesligaGMS4.Enabled = False
+        Else
+            numLigaGSM4.Enabled = True
+            numDesligaGMS4.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cmbVarControleGSM5_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVarControleGSM5.SelectedIndexChanged
+        If cmbVarControleGSM5.SelectedIndex = 0 Or cmbVarControleGSM5.SelectedIndex = 7 Then
+            numLigaGSM5.Enabled = False
+            numDesligaGMS5.Enabled = False
+        Else
+            numLigaGSM5.Enabled = True
+            numDesligaGMS5.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cmbVarControleGSM6_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVarControleGSM6.SelectedIndexChanged
+        If cmbVarControleGSM6.SelectedIndex = 0 Or cmbVarControleGSM6.SelectedIndex = 7 Then
+            numLigaGSM6.Enabled = False
+            numDesligaGMS6.Enabled = False
+        Else
+            numLigaGSM6.Enabled = True
+            numDesligaGMS6.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cmbVarControleGSM7_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVarControleGSM7.SelectedIndexChanged
+        If cmbVarControleGSM7.SelectedIndex = 0 Or cmbVarControleGSM7.SelectedIndex = 7 Then
+            numLigaGSM7.Enabled = False
+            numDesligaGMS7.Enabled = False
+        Else
+            numLigaGSM7.Enabled = True
+            numDesligaGMS7.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cmbVarControleGSM8_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles cmbVarControleGSM8.SelectedIndexChanged
+        If cmbVarControleGSM8.SelectedIndex = 0 Or cmbVarControleGSM8.SelectedIndex = 7 Then
+            numLigaGSM8.Enabled = False
+            numDesligaGMS8.Enabled = False
+        Else
+            numLigaGSM8.Enabled = True
+            numDesligaGMS8.Enabled = True
+        End If
+    End Sub
+
+    ' Sobre o Form
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        ' Close raises FormClosing, and a handler there can cancel it. The form's lifetime ends
+        ' only if closing goes through.
+        Me.Close()
+    End Sub
+#End Region
+
+
+End Class
+
+Namespace My.Resources
+    
+    '''<summary>
+    '''  A strongly-typed resource class, for looking up localized strings, etc.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "2.0.0.0"), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Private resourceCulture As Global.System.Globalization.CultureInfo
+
+        '''<summary>
+        '''  Returns the cached ResourceManager instance used by this class.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                ' The manager is created on first use without a lock. Concurrent first calls can
+                ' each build one, and the last assignment is the one kept.
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    ' The base name must equal the embedded resource's full name. A mismatch
+                    ' surfaces only when the first lookup throws MissingManifestResourceException.
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("UTR_Config.Resources", GetType(Resources).Assembly)
+                    resourceMan = temp
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Overrides the current thread's CurrentUICulture property for all
+        '''  resource lookups using this strongly typed resource class.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
+        Friend Property Culture() As Global.System.Globalization.CultureInfo
+            Get
+                ' Nothing here means lookups use the current thread's CurrentUICulture.
+                Return resourceCulture
+            End Get
+            Set(ByVal value As Global.System.Globalization.CultureInfo)
+                resourceCulture = value
+            End Set
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Simple_DOCUMENTS() As System.Drawing.Bitmap
+            Get
+                ' The key contains a space while the property name uses an underscore. A missing
+                ' key returns Nothing, and CType passes that through. A resource of another type
+                ' throws InvalidCastException.
+                Dim obj As Object = ResourceManager.GetObject("Simple DOCUMENTS", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Simple_Floppy() As System.Drawing.Bitmap
+            Get
+                ' The same rule applies: the key is the resource name with its space, not the
+                ' property name.
+                Dim obj As Object = ResourceManager.GetObject("Simple Floppy", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
+
+Namespace My
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "8.0.0.0"),  _
+     Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Friend NotInheritable Class MySettings
+        Inherits Global.System.Configuration.ApplicationSettingsBase
+
+        ''' <summary>
+        ''' Synchronized wraps the instance so property reads and writes are serialized across
+        ''' threads.
+        ''' </summary>
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings), MySettings)
+
+#Region "My.Settings Auto-Save Functionality"
+#If _MyType = "WindowsForms" Then
+        Private Shared addedHandler As Boolean
+
+        Private Shared addedHandlerLockObject As New Object
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
+        Private Shared Sub AutoSaveSettings(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
+            ' Saving happens only if the application is configured to save settings on exit.
+            ' Otherwise changes made during the run are discarded at shutdown.
+            If My.Application.SaveMySettingsOnExit Then
+                My.Settings.Save()
+            End If
+        End Sub
+#End If
+#End Region
+
+        Public Shared ReadOnly Property [Default]() As MySettings
+            Get
+
+#If _MyType = "WindowsForms" Then
+                   ' The lock is double-checked, so the Shutdown handler is attached exactly once.
+                   ' This holds even if several threads read Default at the same time before the
+                   ' flag is set.
+                   If Not addedHandler Then
+                        SyncLock addedHandlerLockObject
+                            If Not addedHandler Then
+                                AddHandler My.Application.Shutdown, AddressOf AutoSaveSettings
+                                addedHandler = True
+                            End If
+                        End SyncLock
+                    End If
+#End If
+                Return defaultInstance
+            End Get
+        End Property
+    End Class
+End Namespace
+
+Namespace My
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.UTR_Config.My.MySettings
+            Get
+                ' Going through Default means the first read of My.Settings also attaches the
+                ' auto-save handler.
+                Return Global.UTR_Config.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
