@@ -53,8 +53,9 @@ Public Class ProtocoloSerial
         Dim Recebidos As Integer
 
         Try
-            ' Bytes left from an earlier exchange would be taken as this reply.
-            SerialPort.ReadExisting()
+            ' Bytes left from an earlier exchange would be taken as this reply. With none there it is
+            ' skipped, as Mono's ReadExisting would wait for one.
+            If SerialPort.BytesToRead > 0 Then SerialPort.ReadExisting()
             SerialPort.Write(FrameEnvio, 0, FrameEnvio.Length)
             SerialPort.ReadTimeout = TempoResposta
             Do While Recebidos < Resposta.Length

@@ -2,6 +2,6 @@
 ''' Plain data holder; both fields start as Nothing and nothing checks them.
 ''' </summary>
 Public Class Leitura
-    Public a As Array
+    Public Valores As Array
     Public Valor As String
 End Class

@@ -36,7 +36,6 @@ Partial Class ProtocoloSerial
         '
         'SerialPort
         '
-        Me.SerialPort.ParityReplace = CType(0, Byte)
         Me.SerialPort.RtsEnable = True
         '
         'Timer

@@ -166,8 +166,8 @@ erro:
                 End If
             Loop
             ' Discards whatever arrived past the counted bytes, so it cannot be taken as the start
-            ' of the next reply.
-            SerialPort.ReadExisting()
+            ' of the next reply. Skipped when nothing is there, since Mono's ReadExisting then waits.
+            If SerialPort.BytesToRead > 0 Then SerialPort.ReadExisting()
             ' Timer_Tick is the only place that stops the timer during the loop, so a disabled
             ' timer here means the reply timed out.
             If Timer.Enabled = False Then
@@ -490,7 +490,7 @@ erro:
         ElseIf bufferRX(ServerClientMode) = 2 Then
             Dados(0) = 0
         End If
-        Retorno.a = Dados
+        Retorno.Valores = Dados
         Return Retorno
     End Function
 
@@ -498,7 +498,7 @@ erro:
         Dim Retorno As New Leitura
         Dim Dados(1) As Byte
         Dados(0) = bufferRX(ChannelNumber)
-        Retorno.a = Dados
+        Retorno.Valores = Dados
         Return Retorno
     End Function
 
@@ -506,7 +506,7 @@ erro:
         Dim Retorno As New Leitura
         Dim Dados(1) As Byte
         Dados(0) = bufferRX(TransmitRetries)
-        Retorno.a = Dados
+        Retorno.Valores = Dados
         Return Retorno
     End Function
 
@@ -514,7 +514,7 @@ erro:
         Dim Retorno As New Leitura
         Dim Dados(1) As Byte
         Dados(0) = bufferRX(BroadCastAttemps)
-        Retorno.a = Dados
+        Retorno.Valores = Dados
         Return Retorno
     End Function
 
@@ -522,7 +522,7 @@ erro:
         Dim Retorno As New Leitura
         Dim Dados(1) As Byte
         Dados(0) = bufferRX(SystemID)
-        Retorno.a = Dados
+        Retorno.Valores = Dados
         Return Retorno
     End Function
 
@@ -535,7 +535,7 @@ erro:
         Dados(3) = bufferRX(115)
         Dados(4) = bufferRX(116)
         Dados(5) = bufferRX(117)
-        Retorno.a = Dados
+        Retorno.Valores = Dados
         Return Retorno
     End Function
 
@@ -549,7 +549,7 @@ erro:
         Dados(4) = bufferRX(212)
         Dados(5) = bufferRX(213)
         Dados(6) = bufferRX(214)
-        Retorno.a = Dados
+        Retorno.Valores = Dados
         Return Retorno
     End Function
 
@@ -557,7 +557,7 @@ erro:
         Dim Retorno As New Leitura
         Dim Dados(1) As Byte
         Dados(0) = bufferRX(MaxPower)
-        Retorno.a = Dados
+        Retorno.Valores = Dados
         Return Retorno
     End Function
 
@@ -574,7 +574,7 @@ erro:
         If Dados(1) > 0 Then
             Dados(1) = 1
         End If
-        Retorno.a = Dados
+        Retorno.Valores = Dados
         Return Retorno
     End Function
 
@@ -588,7 +588,7 @@ erro:
         Else
             Dados(0) = 0
         End If
-        Retorno.a = Dados
+        Retorno.Valores = Dados
         Return Retorno
     End Function
 
@@ -603,7 +603,7 @@ erro:
         If Dados(1) > 0 Then
             Dados(1) = 1
         End If
-        Retorno.a = Dados
+        Retorno.Valores = Dados
         Return Retorno
     End Function
 
@@ -615,7 +615,7 @@ erro:
         Else
             Dados(0) = 0
         End If
-        Retorno.a = Dados
+        Retorno.Valores = Dados
         Return Retorno
     End Function
 
@@ -627,7 +627,7 @@ erro:
             ' Copies 64 bytes from address 0, more than ProductIDLongLengt.
             Dados(i) = bufferRX(ProductIDLong + i)
         Next
-        Retorno.a = Dados
+        Retorno.Valores = Dados
         Return Retorno
     End Function
 

@@ -1,0 +1,75 @@
+Imports System.Reflection
+
+''' <summary>
+''' What the tests share: a device stand-in on a serial line, answers to the message boxes and
+''' file dialogs that the forms open, and a form's controls by name.
+''' </summary>
+Module Apoio
+
+    ''' <summary>The serial port that the stand-ins of the tests appear on.</summary>
+    Public Const Porta As String = "/dev/ttyUSB9"
+
+    ''' <summary>Texts of the message boxes answered since the last Responder.</summary>
+    Public Mensagens As New List(Of String)
+    ''' <summary>The file that the next file dialog is answered with.</summary>
+    Public ArquivoDoDialogo As String
+
+    Private WithEvents Relogio As New Timer With {.Interval = 50}
+    Private Const Oculto As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+
+    ''' <summary>Starts the stand-in of the given kind as stubs/dispositivo.sh does; frames go to quadros.</summary>
+    Public Function IniciarDispositivo(ByVal tipo As String, Optional ByVal quadros As String = "") As Process
+        Dim info As New ProcessStartInfo("sh", IO.Path.Combine(Application.StartupPath, "../stubs/dispositivo.sh") & " " & tipo & " " & quadros)
+        info.UseShellExecute = False
+        info.EnvironmentVariables("PORTA") = Porta
+        Dim linha As Process = Process.Start(info)
+        Dim limite As Date = Now.AddSeconds(10)
+        Do Until IO.File.Exists(Porta) OrElse Now > limite
+            Threading.Thread.Sleep(50)
+        Loop
+        ' Gives mono time to start the stand-in behind the line.
+        Threading.Thread.Sleep(1500)
+        Return linha
+    End Function
+
+    Public Sub PararDispositivo(ByVal linha As Process)
+        Process.Start("kill", linha.Id.ToString()).WaitForExit()
+        linha.WaitForExit(5000)
+    End Sub
+
+    ''' <summary>Answers, until the test ends, every message box and file dialog that opens.</summary>
+    Public Sub Responder()
+        Mensagens.Clear()
+        Relogio.Start()
+    End Sub
+
+    Private Sub Relogio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Relogio.Tick
+        For Each janela As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Select Case janela.GetType().Name
+                Case "MessageBoxForm"
+                    Mensagens.Add(janela.GetType().GetField("msgbox_text", Oculto).GetValue(janela))
+                    janela.Close()
+                Case "DialogForm"
+                    Dim dialogo As Object = janela.GetType().GetField("owner", Oculto).GetValue(janela)
+                    Dim tipo As Type = GetType(FileDialog)
+                    CType(tipo.GetField("fileNameComboBox", Oculto).GetValue(dialogo), ComboBox).Text = ArquivoDoDialogo
+                    CType(tipo.GetField("openSaveButton", Oculto).GetValue(dialogo), Button).PerformClick()
+            End Select
+        Next
+    End Sub
+
+    Public Function Controle(Of T As Control)(ByVal janela As Form, ByVal nome As String) As T
+        Return CType(janela.Controls.Find(nome, True)(0), T)
+    End Function
+
+    Public Sub Clicar(ByVal janela As Form, ByVal botao As String)
+        Controle(Of Button)(janela, botao).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Raises a protected event method of a control, as the user's mouse would.</summary>
+    Public Sub Disparar(ByVal controle As Control, ByVal metodo As String, ByVal argumento As EventArgs)
+        controle.GetType().GetMethod(metodo, Oculto).Invoke(controle, New Object() {argumento})
+    End Sub
+
+End Module
