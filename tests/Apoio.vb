@@ -37,6 +37,34 @@ Module Apoio
         linha.WaitForExit(5000)
     End Sub
 
+    ''' <summary>
+    ''' Starts the unit stand-in of the given kind, shows the form on its port, presses Enviar and
+    ''' returns the frames the unit received, each as its bytes.
+    ''' </summary>
+    Public Function Enviar(ByVal janela As Form, ByVal tipo As String) As List(Of Byte())
+        Dim quadros As String = IO.Path.GetTempFileName()
+        Dim unidade As Process = IniciarDispositivo(tipo, quadros)
+        Try
+            Controle(Of ComboBox)(janela, "cmbPortas").Text = Porta
+            Clicar(janela, "btnEnviar")
+        Finally
+            PararDispositivo(unidade)
+        End Try
+        Return IO.File.ReadAllLines(quadros).Select(Function(linha) linha.Split(" "c).Select(Function(h) Convert.ToByte(h, 16)).ToArray()).ToList()
+    End Function
+
+    ''' <summary>The bytes of text, as the tools put a text into a frame.</summary>
+    Public Function Bytes(ByVal texto As String) As Byte()
+        Return texto.Select(Function(c) CByte(AscW(c))).ToArray()
+    End Function
+
+    ''' <summary>Saves the form's screen to a new file with Salvar, and returns the file.</summary>
+    Public Function Salvar(ByVal janela As Form) As String
+        ArquivoDoDialogo = IO.Path.GetTempFileName() & ".cfg"
+        Clicar(janela, "btnSalvar")
+        Return ArquivoDoDialogo
+    End Function
+
     ''' <summary>Answers, until the test ends, every message box and file dialog that opens.</summary>
     Public Sub Responder()
         Mensagens.Clear()

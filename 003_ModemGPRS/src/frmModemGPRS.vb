@@ -53,6 +53,7 @@ Public Class frmModemGPRS
             If (CInt(mskIP.Text.Substring(0, 3)) > 255) Or (CInt(mskIP.Text.Substring(3, 3)) > 255) Or (CInt(mskIP.Text.Substring(6, 3)) > 255) Or (CInt(mskIP.Text.Substring(9, 3)) > 255) Then
                 MsgBox("Endereço IP inválido!", MsgBoxStyle.Information, "Erro")
                 mskIP.Focus()
+                ProtocoloSerial1.FecharPorta()
             Else
                 StatusComm1.ShowStatus()
                 StatusComm1.Start()
@@ -456,7 +457,7 @@ Public Class frmModemGPRS
             Next
         Next
 
-        For Each Group As Control In tabRedeGPRS.Controls
+        For Each Group As Control In tabMensagens.Controls
             For Each obj As Control In Group.Controls
                 ListObjects.Add(obj)
             Next
