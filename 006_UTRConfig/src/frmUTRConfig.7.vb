@@ -248,6 +248,7 @@ Partial Public Class frmUTRConfig
                     If CInt(mskIP.Text.Substring(0, 3)) > 255 Or CInt(mskIP.Text.Substring(3, 3)) > 255 Or CInt(mskIP.Text.Substring(6, 3)) > 255 Or CInt(mskIP.Text.Substring(9, 3)) > 255 Then
                         MsgBox("Endereço IP inválido!", MsgBoxStyle.Information, "Erro")
                         mskIP.Focus()
+                        ProtocoloSerial1.FecharPorta()
                         Exit Sub
                     End If
                     StatusComm1.ShowStatus()
