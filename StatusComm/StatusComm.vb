@@ -15,25 +15,8 @@ Public Class StatusComm
     Public Property ValorInicial As Integer
     Public Property ValorFinal As Integer = 100
 
-    Public Property CommPort() As String
-        Get
-            Return lblPorta.Tag
-        End Get
-        Set(ByVal Value As String)
-            lblPorta.Tag = Value
-            lblPorta.Text = "Porta: " & Value & "   Velocidade: " & BaudRate
-        End Set
-    End Property
-
-    Public Property BaudRate() As String
-        Get
-            Return barProgresso.Tag
-        End Get
-        Set(ByVal Value As String)
-            barProgresso.Tag = Value
-            lblPorta.Text = "Porta: " & CommPort & "   Velocidade: " & Value
-        End Set
-    End Property
+    Public Property CommPort As String
+    Public Property BaudRate As String
 
     Public Sub New()
         lblSituacao.SetBounds(10, 10, 250, 20)
@@ -48,10 +31,11 @@ Public Class StatusComm
         RaiseEvent Aparecer()
     End Sub
 
-    ''' <summary>Puts the progress back at ValorInicial at the start of an exchange.</summary>
+    ''' <summary>Shows the port and speed and puts the progress at ValorInicial, at the start of an exchange.</summary>
     Public Sub Start()
         lblSituacao.ForeColor = Color.Black
         lblSituacao.Text = "Comunicando..."
+        lblPorta.Text = "Porta: " & CommPort & "   Velocidade: " & BaudRate
         barProgresso.Minimum = ValorInicial
         barProgresso.Maximum = ValorFinal
         barProgresso.Value = ValorInicial

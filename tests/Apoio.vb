@@ -65,6 +65,14 @@ Module Apoio
         Return ArquivoDoDialogo
     End Function
 
+    ''' <summary>Creates and shows a form as the program does, and answers its dialogs.</summary>
+    Public Function Mostrar(Of T As {Form, New})() As T
+        Dim janela As New T
+        janela.Show()
+        Responder()
+        Return janela
+    End Function
+
     ''' <summary>Answers, until the test ends, every message box and file dialog that opens.</summary>
     Public Sub Responder()
         Mensagens.Clear()

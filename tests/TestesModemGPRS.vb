@@ -2,13 +2,6 @@
 <TestFixture()>
 Public Class TestesModemGPRS
 
-    Private Function Abrir() As Modem_GPRS.frmModemGPRS
-        Dim janela As New Modem_GPRS.frmModemGPRS
-        janela.Show()
-        Responder()
-        Return janela
-    End Function
-
     Private Sub Preencher(ByVal janela As Form, ByVal ip As String, ByVal texto As String)
         Controle(Of MaskedTextBox)(janela, "mskIP").Text = ip
         Controle(Of NumericUpDown)(janela, "numServerPortGSM").Value = 8080
@@ -24,7 +17,7 @@ Public Class TestesModemGPRS
 
     <Test()>
     Public Sub EnviarMandaOsValoresDaTelaNoQuadro()
-        Using janela As Form = Abrir()
+        Using janela As Form = Mostrar(Of Modem_GPRS.frmModemGPRS)()
             Preencher(janela, "192168001010", "x")
             Dim quadros As List(Of Byte()) = Enviar(janela, "modem-gprs")
 
@@ -44,7 +37,7 @@ Public Class TestesModemGPRS
 
     <Test()>
     Public Sub IPInvalidoNaoEnviaNadaEDepoisDeCorrigidoEnvia()
-        Using janela As Form = Abrir()
+        Using janela As Form = Mostrar(Of Modem_GPRS.frmModemGPRS)()
             Preencher(janela, "192300001010", "x")
             Assert.IsEmpty(Enviar(janela, "modem-gprs"))
             Assert.AreEqual({"Endereço IP inválido!"}, Mensagens)
@@ -58,7 +51,7 @@ Public Class TestesModemGPRS
     Public Sub TipoDeConexaoLigaOsCamposDoTipoEDesligaOsDoOutro()
         Dim csd() As String = {"chkIniciarCSD", "mskTelefoneCSD"}
         Dim gprs() As String = {"cmbProtocolo", "chkGPRSAutomatica", "mskIP", "numServerPortGSM", "txtPontoDeAcessoGSM", "txtUsuatioGSM", "txtSenhaGSM"}
-        Using janela As Form = Abrir()
+        Using janela As Form = Mostrar(Of Modem_GPRS.frmModemGPRS)()
             For Each tipo As Integer In {1, 0}
                 Controle(Of ComboBox)(janela, "cmbConexão").SelectedIndex = tipo
                 For Each nome As String In csd
@@ -73,7 +66,7 @@ Public Class TestesModemGPRS
 
     <Test()>
     Public Sub SalvarEDepoisAbrirRestauraTodosOsCampos()
-        Using janela As Form = Abrir()
+        Using janela As Form = Mostrar(Of Modem_GPRS.frmModemGPRS)()
             Preencher(janela, "010000000001", "a")
             Controle(Of ComboBox)(janela, "cmbVelocidade").SelectedIndex = 4
             Salvar(janela)

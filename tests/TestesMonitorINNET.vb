@@ -4,13 +4,6 @@ Public Class TestesMonitorINNET
 
     ReadOnly Nomes() As String = {"BOMBA1", "POCO", "RESERV01", "A", "", "TANQUE", "B2", "CAIXA", "FILTRO", "VALVULA8"}
 
-    Private Function Abrir() As Monitor_INNET.frmMonitorINNET
-        Dim janela As New Monitor_INNET.frmMonitorINNET
-        janela.Show()
-        Responder()
-        Return janela
-    End Function
-
     ''' <summary>Output n: its control (list index) and its on/off thresholds.</summary>
     Private Sub Saida(ByVal janela As Form, ByVal n As Integer, ByVal indice As Integer, ByVal liga As Integer, ByVal desliga As Integer)
         Controle(Of ComboBox)(janela, "cmbControle" & n).SelectedIndex = indice
@@ -20,7 +13,7 @@ Public Class TestesMonitorINNET
 
     <Test()>
     Public Sub EnviarMandaNomesEnderecosEControlesNoQuadro()
-        Using janela As Form = Abrir()
+        Using janela As Form = Mostrar(Of Monitor_INNET.frmMonitorINNET)()
             For i As Integer = 1 To 10
                 Controle(Of TextBox)(janela, "txtIdentificacao" & i).Text = Nomes(i - 1)
             Next
@@ -43,7 +36,7 @@ Public Class TestesMonitorINNET
 
     <Test()>
     Public Sub EntradaDigitalDesligaOsLimitesDaquelaSaida()
-        Using janela As Form = Abrir()
+        Using janela As Form = Mostrar(Of Monitor_INNET.frmMonitorINNET)()
             For n As Integer = 1 To 4
                 For Each caso In New Dictionary(Of Integer, Boolean) From {{5, False}, {0, True}, {12, False}, {3, True}}
                     Controle(Of ComboBox)(janela, "cmbControle" & n).SelectedIndex = caso.Key
@@ -56,7 +49,7 @@ Public Class TestesMonitorINNET
 
     <Test()>
     Public Sub SemPortaEscolhidaAvisaENaoEnvia()
-        Using janela As Form = Abrir()
+        Using janela As Form = Mostrar(Of Monitor_INNET.frmMonitorINNET)()
             Controle(Of ComboBox)(janela, "cmbPortas").SelectedIndex = -1
             Clicar(janela, "btnEnviar")
             Assert.AreEqual({"Selecione a porta serial para comunicação"}, Mensagens)
@@ -66,7 +59,7 @@ Public Class TestesMonitorINNET
 
     <Test()>
     Public Sub SalvarEDepoisAbrirRestauraOs25Campos()
-        Using janela As Form = Abrir()
+        Using janela As Form = Mostrar(Of Monitor_INNET.frmMonitorINNET)()
             Controle(Of ComboBox)(janela, "cmbBaudRate").Text = "19200"
             Controle(Of TextBox)(janela, "txtIdentificacao1").Text = "PRIMEIRO"
             Controle(Of TextBox)(janela, "txtIdentificacao10").Text = "ULTIMO"

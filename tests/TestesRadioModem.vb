@@ -36,9 +36,7 @@ Public Class TestesRadioModem
     Public Sub EnviarEDepoisLerTrazDeVoltaOQueFoiEnviado()
         Dim modem As Process = IniciarDispositivo("radio-modem")
         Try
-            Using janela As New WindowsApplication1.frmSpreadSpectrum
-                janela.Show()
-                Responder()
+            Using janela As Form = Mostrar(Of WindowsApplication1.frmSpreadSpectrum)()
                 Controle(Of ComboBox)(janela, "cmbPortas").Text = Porta
                 Preencher(janela, 20, 2, "19200", True, 0)
                 Clicar(janela, "btnEnviar")
@@ -57,9 +55,7 @@ Public Class TestesRadioModem
     <Test()>
     Public Sub SalvarEDepoisAbrirRestauraATela()
         Dim arquivo As String = IO.Path.GetTempFileName() & ".txt"
-        Using janela As New WindowsApplication1.frmSpreadSpectrum
-            janela.Show()
-            Responder()
+        Using janela As Form = Mostrar(Of WindowsApplication1.frmSpreadSpectrum)()
             Preencher(janela, 40, 3, "4800", True, 50)
             ArquivoDoDialogo = arquivo
             Clicar(janela, "btnSalvar")
@@ -74,9 +70,7 @@ Public Class TestesRadioModem
         Dim linha As Process = Process.Start("socat", "pty,rawer,link=" & Porta & " EXEC:'sleep 60'")
         Threading.Thread.Sleep(1000)
         Try
-            Using janela As New WindowsApplication1.frmSpreadSpectrum
-                janela.Show()
-                Responder()
+            Using janela As Form = Mostrar(Of WindowsApplication1.frmSpreadSpectrum)()
                 Controle(Of ComboBox)(janela, "cmbPortas").Text = Porta
                 Clicar(janela, "btnEnviar")
                 Assert.AreEqual("Erro de comunicação serial. Sem resposta.", Mensagens.First())

@@ -5,9 +5,7 @@ Public Class TestesTelecomandoGSM
     ReadOnly Numeros() As String = {"mskNumerosms1", "mskNumerosms2", "mskNumerosms3", "mskCentromsg"}
 
     Private Function Abrir() As Telecomando_GSM.frmTelecomandoGSM
-        Dim janela As New Telecomando_GSM.frmTelecomandoGSM
-        janela.Show()
-        Responder()
+        Dim janela As Telecomando_GSM.frmTelecomandoGSM = Mostrar(Of Telecomando_GSM.frmTelecomandoGSM)()
         For i As Integer = 0 To 3
             Controle(Of MaskedTextBox)(janela, Numeros(i)).Text = "119876543" & i
         Next

@@ -3,9 +3,7 @@
 Public Class TestesUTRConfig
 
     Private Function Abrir(ByVal tipo As String) As UTR_Config.frmUTRConfig
-        Dim janela As New UTR_Config.frmUTRConfig
-        janela.Show()
-        Responder()
+        Dim janela As UTR_Config.frmUTRConfig = Mostrar(Of UTR_Config.frmUTRConfig)()
         Controle(Of ComboBox)(janela, "cmbTipoDeUTR").Text = tipo
         Return janela
     End Function
