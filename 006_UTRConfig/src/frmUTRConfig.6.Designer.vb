@@ -55,6 +55,10 @@ Partial Class frmUTRConfig
     Friend WithEvents numFEInnet1 As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' This group is switched as a whole by the hardware version handler and is never toggled per
+    ''' control.
+    ''' </summary>
     Friend WithEvents grpSaidasAnalogicas As System.Windows.Forms.GroupBox
     Friend WithEvents mskIP As System.Windows.Forms.MaskedTextBox
     Friend WithEvents btnExit As System.Windows.Forms.Button
