@@ -32,6 +32,13 @@ Module Apoio
         Return linha
     End Function
 
+    ''' <summary>A serial line with nothing behind it that answers.</summary>
+    Public Function IniciarLinhaMuda() As Process
+        Dim linha As Process = Process.Start("socat", "pty,rawer,link=" & Porta & " EXEC:'sleep 60'")
+        Threading.Thread.Sleep(1000)
+        Return linha
+    End Function
+
     Public Sub PararDispositivo(ByVal linha As Process)
         Process.Start("kill", linha.Id.ToString()).WaitForExit()
         linha.WaitForExit(5000)

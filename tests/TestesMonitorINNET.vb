@@ -58,6 +58,26 @@ Public Class TestesMonitorINNET
     End Sub
 
     <Test()>
+    Public Sub UnidadeMudaOuPortaQueNaoAbreMostramOErro()
+        Dim linha As Process = IniciarLinhaMuda()
+        Try
+            Using janela As Form = Mostrar(Of Monitor_INNET.frmMonitorINNET)()
+                Controle(Of ComboBox)(janela, "cmbPortas").Text = Porta
+                Clicar(janela, "btnEnviar")
+                Assert.AreEqual({"Erro de comunicação com o dispositivo."}, Mensagens)
+                Assert.IsFalse(Controle(Of Control)(janela, "StatusComm1").Visible)
+
+                PararDispositivo(linha)
+                Mensagens.Clear()
+                Clicar(janela, "btnEnviar")
+                Assert.AreEqual({"Erro ao abrir a porta serial. Ela pode estar sendo utilizada por outro aplicativo!"}, Mensagens)
+            End Using
+        Finally
+            If Not linha.HasExited Then PararDispositivo(linha)
+        End Try
+    End Sub
+
+    <Test()>
     Public Sub SalvarEDepoisAbrirRestauraOs25Campos()
         Using janela As Form = Mostrar(Of Monitor_INNET.frmMonitorINNET)()
             Controle(Of ComboBox)(janela, "cmbBaudRate").Text = "19200"

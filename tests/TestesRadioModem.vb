@@ -67,8 +67,7 @@ Public Class TestesRadioModem
 
     <Test()>
     Public Sub ModemQueNaoRespondeMostraOErroEOProgramaSegue()
-        Dim linha As Process = Process.Start("socat", "pty,rawer,link=" & Porta & " EXEC:'sleep 60'")
-        Threading.Thread.Sleep(1000)
+        Dim linha As Process = IniciarLinhaMuda()
         Try
             Using janela As Form = Mostrar(Of WindowsApplication1.frmSpreadSpectrum)()
                 Controle(Of ComboBox)(janela, "cmbPortas").Text = Porta
