@@ -60,6 +60,14 @@ Module Apoio
         Return IO.File.ReadAllLines(quadros).Select(Function(linha) linha.Split(" "c).Select(Function(h) Convert.ToByte(h, 16)).ToArray()).ToList()
     End Function
 
+    ''' <summary>Enviar that must succeed: no message shown and exactly one frame received, returned.</summary>
+    Public Function EnviarUmQuadro(ByVal janela As Form, ByVal tipo As String) As Byte()
+        Dim quadros As List(Of Byte()) = Enviar(janela, tipo)
+        Assert.IsEmpty(Mensagens)
+        Assert.AreEqual(1, quadros.Count)
+        Return quadros(0)
+    End Function
+
     ''' <summary>The bytes of text, as the tools put a text into a frame.</summary>
     Public Function Bytes(ByVal texto As String) As Byte()
         Return texto.Select(Function(c) CByte(AscW(c))).ToArray()

@@ -19,11 +19,7 @@ Public Class TestesModemGPRS
     Public Sub EnviarMandaOsValoresDaTelaNoQuadro()
         Using janela As Form = Mostrar(Of Modem_GPRS.frmModemGPRS)()
             Preencher(janela, "192168001010", "x")
-            Dim quadros As List(Of Byte()) = Enviar(janela, "modem-gprs")
-
-            Assert.IsEmpty(Mensagens)
-            Assert.AreEqual(1, quadros.Count)
-            Dim q() As Byte = quadros(0)
+            Dim q() As Byte = EnviarUmQuadro(janela, "modem-gprs")
             Assert.AreEqual(New Byte() {&HCA, &HCF, 7}, q.Take(3))
             Assert.AreEqual(New Byte() {192, 168, 1, 10, 8080 \ 256, 8080 Mod 256}, q.Skip(10).Take(6))
             Assert.AreEqual(Bytes("apn.x".PadRight(30) & "ux".PadRight(10) & "sx".PadRight(10)), q.Skip(16).Take(50))

@@ -23,14 +23,11 @@ Public Class TestesMonitorINNET
             Saida(janela, 2, 0, 50, 40)
             Saida(janela, 3, 6, 0, 0)
             Saida(janela, 4, 4, 90, 10)
-            Dim quadros As List(Of Byte()) = Enviar(janela, "monitor-innet")
-
-            Assert.IsEmpty(Mensagens)
-            Assert.AreEqual(1, quadros.Count)
+            Dim quadro() As Byte = EnviarUmQuadro(janela, "monitor-innet")
             Dim esperado As New List(Of Byte) From {&HCA, &HCC}
             esperado.AddRange(Bytes(String.Concat(Nomes.Select(Function(nome) nome.PadRight(8)))))
             esperado.AddRange(New Byte() {3, 1, 80, 20, 0, 0, 0, 6, 0, 0, 4, 90, 10, 200, &HAA})
-            Assert.AreEqual(esperado, quadros(0))
+            Assert.AreEqual(esperado, quadro)
         End Using
     End Sub
 

@@ -21,15 +21,12 @@ Public Class TestesTelecomandoGSM
             For i As Integer = 1 To 8
                 Controle(Of ComboBox)(janela, "cmbNumeros" & i).SelectedIndex = (i - 1) Mod 7
             Next
-            Dim quadros As List(Of Byte()) = Enviar(janela, "telecomando-gsm")
-
-            Assert.IsEmpty(Mensagens)
-            Assert.AreEqual(1, quadros.Count)
+            Dim quadro() As Byte = EnviarUmQuadro(janela, "telecomando-gsm")
             Dim textos As String = "PORTA ABERTA".PadRight(13) & New String(" "c, 13 * 14) & "BOMBA".PadRight(13)
             Dim esperado As New List(Of Byte) From {&HCA, &HCC}
             esperado.AddRange(Bytes("1198765430" & "1198765431" & "1198765432" & "1198765433" & textos))
             esperado.AddRange(New Byte() {1, &H12, &H34, &H56, &H71, &HAA})
-            Assert.AreEqual(esperado, quadros(0))
+            Assert.AreEqual(esperado, quadro)
         End Using
     End Sub
 

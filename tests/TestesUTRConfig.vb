@@ -45,10 +45,7 @@ Public Class TestesUTRConfig
             Valor(janela, "numLigaInnet1", 70)
             Valor(janela, "numDesliga1", 30)
             Indice(janela, "cmbControleInnet2", 5)
-            Dim quadros As List(Of Byte()) = Enviar(janela, "utr-innet")
-
-            Assert.IsEmpty(Mensagens)
-            Dim q() As Byte = quadros.Single()
+            Dim q() As Byte = EnviarUmQuadro(janela, "utr-innet")
             Assert.AreEqual(50, q.Length)
             Assert.AreEqual(New Byte() {&HCA, &HCC, 500 \ 256, 500 Mod 256}, q.Take(4))
             Assert.AreEqual(New Byte() {4, 9, 2, 70, 30, 5, 0, 0}, q.Skip(20).Take(8))
@@ -66,10 +63,7 @@ Public Class TestesUTRConfig
             Controle(Of MaskedTextBox)(janela, "mskNumerosmsGSM1").Text = "1112345678"
             Controle(Of TextBox)(janela, "txtMensagemGSM3").Text = "FALHA"
             Indice(janela, "cmbBandaOperacaoGSM", 1)
-            Dim quadros As List(Of Byte()) = Enviar(janela, "utr-gsm")
-
-            Assert.IsEmpty(Mensagens)
-            Dim q() As Byte = quadros.Single()
+            Dim q() As Byte = EnviarUmQuadro(janela, "utr-gsm")
             Assert.AreEqual(207, q.Length)
             Assert.AreEqual(New Byte() {&HCA, &HCE}, q.Take(2))
             Assert.AreEqual(New Byte() {200, 10, 1, 2, 3, 502 \ 256, 502 Mod 256}, q.Skip(62).Take(7))
@@ -90,10 +84,7 @@ Public Class TestesUTRConfig
             Indice(janela, "cmbVariavelControleConnFlex1", 3)
             Valor(janela, "numLigaConnFlex1", 60)
             Valor(janela, "numDesligaConnFlex1", 20)
-            Dim quadros As List(Of Byte()) = Enviar(janela, "utr-connflex")
-
-            Assert.IsEmpty(Mensagens)
-            Dim q() As Byte = quadros.Single()
+            Dim q() As Byte = EnviarUmQuadro(janela, "utr-connflex")
             Assert.AreEqual(74, q.Length)
             Assert.AreEqual(New Byte() {&HCA, &HCD, 300 \ 256, 300 Mod 256}, q.Take(4))
             Assert.AreEqual(2, q(20))
