@@ -52,6 +52,24 @@ Public Class TestesStartup
     End Sub
 
     <Test()>
+    Public Sub FerramentaQueNaoIniciaMostraOErroEOMenuFica()
+        Dim ferramenta As String = IO.Path.Combine(Application.StartupPath, "monitorinnet.exe")
+        IO.File.Move(ferramenta, ferramenta & ".fora")
+        Try
+            Using menu As New Startup.frmStartup
+                menu.Show()
+                Responder()
+                Dim link As LinkLabel = Controle(Of LinkLabel)(menu, "lnkMonitorInnet")
+                Disparar(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+                Assert.AreEqual(1, Mensagens.Count)
+                Assert.IsTrue(menu.Visible)
+            End Using
+        Finally
+            IO.File.Move(ferramenta & ".fora", ferramenta)
+        End Try
+    End Sub
+
+    <Test()>
     Public Sub SairFechaOMenu()
         Dim menu As New Startup.frmStartup
         menu.Show()

@@ -34,7 +34,13 @@ Public Class frmStartup
     Private Sub lnkRadioModem_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkRadioModem.LinkClicked
         Me.Hide()
         ' Tools are looked up in the launcher's own folder, so each executable must sit beside it.
-        App = Process.Start(Application.StartupPath & "\RadioModem.exe")
+        ' One that cannot be started is reported and the menu comes back at once.
+        Try
+            App = Process.Start(Application.StartupPath & "\RadioModem.exe")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Erro")
+            Me.Show()
+        End Try
 
 
     End Sub
@@ -46,17 +52,32 @@ Public Class frmStartup
 
     Private Sub lnkUTR_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkUTR.LinkClicked
         Me.Hide()
-        App = Process.Start(Application.StartupPath & "\utrconfig.exe")
+        Try
+            App = Process.Start(Application.StartupPath & "\utrconfig.exe")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Erro")
+            Me.Show()
+        End Try
     End Sub
 
     Private Sub lnkTelecomando_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkTelecomando.LinkClicked
         Me.Hide()
-        App = Process.Start(Application.StartupPath & "\telecomandogsm.exe")
+        Try
+            App = Process.Start(Application.StartupPath & "\telecomandogsm.exe")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Erro")
+            Me.Show()
+        End Try
     End Sub
 
     Private Sub lnkMonitorInnet_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMonitorInnet.LinkClicked
         Me.Hide()
-        App = Process.Start(Application.StartupPath & "\monitorinnet.exe")
+        Try
+            App = Process.Start(Application.StartupPath & "\monitorinnet.exe")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Erro")
+            Me.Show()
+        End Try
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
@@ -67,18 +88,25 @@ Public Class frmStartup
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         Me.Hide()
-        App = Process.Start(Application.StartupPath & "\modemgsmgprs.exe")
+        Try
+            App = Process.Start(Application.StartupPath & "\modemgsmgprs.exe")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Erro")
+            Me.Show()
+        End Try
     End Sub
 
     ''' <summary>
-    ''' Polls every 500 ms, as set in the designer. App stays Nothing until a tool is first started;
-    ''' once that tool has exited, the menu is shown again.
+    ''' Polls every 500 ms, as set in the designer. App is Nothing while no tool has been started;
+    ''' once the started tool has exited, the menu is shown again and the process is released.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         If IsNothing(App) Then
         ElseIf App.HasExited Then
             Me.Show()
+            App.Dispose()
+            App = Nothing
         End If
 
     End Sub
