@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 ''' <summary>The radio modem tool, frmSpreadSpectrum, against the radio modem stand-in.</summary>
 <TestFixture()>
 Public Class TestesRadioModem
@@ -46,6 +48,41 @@ Public Class TestesRadioModem
                 Clicar(janela, "btnLer")
                 Conferir(janela, 20, 2, "19200", True, 0)
                 Assert.IsEmpty(Mensagens)
+            End Using
+        Finally
+            PararDispositivo(modem)
+        End Try
+    End Sub
+
+    <Test()>
+    Public Sub OEnlaceDizSeGravouDescartaOQueSobrouEFalhaComAPortaFechada()
+        Dim modem As Process = IniciarDispositivo("radio-modem")
+        Try
+            Using janela As Form = Mostrar(Of WindowsApplication1.frmSpreadSpectrum)()
+                Dim enlace As WindowsApplication1.ProtocoloSerial = Controle(Of WindowsApplication1.ProtocoloSerial)(janela, "ProtocoloSerial1")
+                Dim linha As IO.Ports.SerialPort = enlace.GetType().GetProperty("SerialPort", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(enlace)
+                enlace.PortaSerial = Porta
+                Assert.IsTrue(enlace.AbrirPorta())
+                Assert.IsTrue(enlace.EnterAtCommandMode())
+                Assert.IsTrue(enlace.Escrever())
+
+                ' A reply that nobody reads; should FecharPorta wait on it, the watchdog drops it.
+                linha.Write(New Byte() {&HCC, &HC0, 0, 4}, 0, 4)
+                Threading.Thread.Sleep(500)
+                Dim esperou As Boolean
+                Dim vigia As New Timer With {.Interval = 3000}
+                AddHandler vigia.Tick, Sub()
+                                           esperou = True
+                                           linha.ReadExisting()
+                                       End Sub
+                vigia.Start()
+                enlace.FecharPorta()
+                vigia.Dispose()
+                Assert.IsFalse(esperou)
+                Assert.IsFalse(linha.IsOpen)
+
+                Assert.IsFalse(enlace.Ler())
+                Assert.AreEqual(1, Mensagens.Count)
             End Using
         Finally
             PararDispositivo(modem)

@@ -25,9 +25,10 @@ erro:
     ''' <summary>This procedure closes the serial port.</summary>
     Public Sub FecharPorta()
         If SerialPort.IsOpen = True Then
-            ' Waits until BytesToRead reaches zero before closing, pumping messages while it
-            ' waits.
+            ' Bytes that arrived unread, such as a late reply, are discarded until BytesToRead
+            ' reaches zero before closing, pumping messages while it waits.
             While SerialPort.BytesToRead > 0
+                SerialPort.DiscardInBuffer()
                 Application.DoEvents()
             End While
             SerialPort.Close()
@@ -41,8 +42,9 @@ erro:
     Dim _ByteRx As Byte
 
     ''' <summary>This function writes all the configuration addresses of the RF Module from the transmission buffer.</summary>
+    ''' <returns>True if every address was written.</returns>
     Public Function Escrever() As Boolean
-        Dim Retorno As Boolean
+        Dim Retorno As Boolean = True
         Dim Dado(0) As Byte
         Dim Enderecos(25) As Byte
 
@@ -81,6 +83,7 @@ erro:
         For i As Integer = 0 To 25
             Dado(0) = bufferTX(Enderecos(i))
             If Not E2pW(Enderecos(i), Dado) Then
+                Retorno = False
                 Exit For
             End If
             ' At least 1.3 s over 26 writes, on top of the reply waits.
@@ -181,7 +184,10 @@ erro:
         Exit Function
 
 erro:
+        ' A failed write, such as on a closed port, is shown and marked as a failed exchange.
         MsgBox(Err.Description)
+        FrameRx(0) = 255
+        Return FrameRx
     End Function
 
     ''' <summary>This procedure serves to write the serial port into a byte, this procedure makes an event common to the protocol and the serial port reception.</summary>
