@@ -63,7 +63,7 @@ Public Class TestesModemGPRS
     <Test()>
     Public Sub SalvarEDepoisAbrirRestauraTodosOsCampos()
         Using janela As Form = Mostrar(Of Modem_GPRS.frmModemGPRS)()
-            Preencher(janela, "010000000001", "a")
+            Preencher(janela, "010000000001", "a;\")
             Controle(Of ComboBox)(janela, "cmbVelocidade").SelectedIndex = 4
             Salvar(janela)
             Preencher(janela, "192168001010", "b")
@@ -71,11 +71,11 @@ Public Class TestesModemGPRS
             Clicar(janela, "btnAbrir")
 
             Assert.AreEqual("010000000001", Controle(Of MaskedTextBox)(janela, "mskIP").Text)
-            Assert.AreEqual("apn.a", Controle(Of TextBox)(janela, "txtPontoDeAcessoGSM").Text)
-            Assert.AreEqual("sa", Controle(Of TextBox)(janela, "txtSenhaGSM").Text)
+            Assert.AreEqual("apn.a;\", Controle(Of TextBox)(janela, "txtPontoDeAcessoGSM").Text)
+            Assert.AreEqual("sa;\", Controle(Of TextBox)(janela, "txtSenhaGSM").Text)
             Assert.AreEqual(4, Controle(Of ComboBox)(janela, "cmbVelocidade").SelectedIndex)
-            Assert.AreEqual("alarme a", Controle(Of TextBox)(janela, "txtMsg1").Text)
-            Assert.AreEqual("fim a", Controle(Of TextBox)(janela, "txtMsg10").Text)
+            Assert.AreEqual("alarme a;\", Controle(Of TextBox)(janela, "txtMsg1").Text)
+            Assert.AreEqual("fim a;\", Controle(Of TextBox)(janela, "txtMsg10").Text)
         End Using
     End Sub
 

@@ -387,11 +387,11 @@ Public Class frmModemGPRS
 
         For Each obj As Control In ListObjects
             ' Matching on the exact type name leaves out subclasses of these controls. Combos are
-            ' saved as SelectedIndex, not as text. A ';' typed in any text shifts every later
-            ' field when the file is read back.
+            ' saved as SelectedIndex, not as text. A ';' or '\' typed in a text is written with a
+            ' '\' before it, so that it is not read back as a separator.
             If obj.GetType.ToString = "System.Windows.Forms.TextBox" Then
                 TXT = CType(obj, TextBox)
-                strACSII += ";" + TXT.Text
+                strACSII += ";" + TXT.Text.Replace("\", "\\").Replace(";", "\;")
             ElseIf obj.GetType.ToString = "System.Windows.Forms.MaskedTextBox" Then
                 MskTXT = CType(obj, MaskedTextBox)
                 strACSII += ";" + MskTXT.Text
@@ -432,7 +432,11 @@ Public Class frmModemGPRS
 
         'Classificando os dados pelo seu separador ";"
         For i As Integer = 0 To strTotalchar.Length - 1
-            If strTotalchar(i) <> ";" Then
+            If strTotalchar(i) = "\" AndAlso i + 1 < strTotalchar.Length AndAlso (strTotalchar(i + 1) = ";" OrElse strTotalchar(i + 1) = "\") Then
+                ' A ';' or '\' that btnSalvar_Click wrote with a '\' before it belongs to the text.
+                i += 1
+                strValores(j) += strTotalchar(i)
+            ElseIf strTotalchar(i) <> ";" Then
                 strValores(j) += strTotalchar(i)
             Else
                 j += 1
@@ -469,7 +473,8 @@ Public Class frmModemGPRS
         For Each obj As Control In ListObjects
             If obj.GetType.ToString = "System.Windows.Forms.TextBox" Then
                 TXT = CType(obj, TextBox)
-                TXT.Text = strValores(j)
+                ' Cut to MaxLength, as typing is, so that SendFrame's padding never goes negative.
+                TXT.Text = Mid(strValores(j), 1, TXT.MaxLength)
                 j += 1
             ElseIf obj.GetType.ToString = "System.Windows.Forms.MaskedTextBox" Then
                 MskTXT = CType(obj, MaskedTextBox)
