@@ -78,7 +78,7 @@ Public Class TestesMonitorINNET
     Public Sub SalvarEDepoisAbrirRestauraOs25Campos()
         Using janela As Form = Mostrar(Of Monitor_INNET.frmMonitorINNET)()
             Controle(Of ComboBox)(janela, "cmbBaudRate").Text = "19200"
-            Controle(Of TextBox)(janela, "txtIdentificacao1").Text = "PRIMEIRO"
+            Controle(Of TextBox)(janela, "txtIdentificacao1").Text = "PRI;MEI\"
             Controle(Of TextBox)(janela, "txtIdentificacao10").Text = "ULTIMO"
             Controle(Of NumericUpDown)(janela, "numEnderecoModbus").Value = 77
             Saida(janela, 2, 7, 0, 0)
@@ -93,7 +93,7 @@ Public Class TestesMonitorINNET
             Clicar(janela, "Button4")
 
             Assert.AreEqual("19200", Controle(Of ComboBox)(janela, "cmbBaudRate").Text)
-            Assert.AreEqual("PRIMEIRO", Controle(Of TextBox)(janela, "txtIdentificacao1").Text)
+            Assert.AreEqual("PRI;MEI\", Controle(Of TextBox)(janela, "txtIdentificacao1").Text)
             Assert.AreEqual("ULTIMO", Controle(Of TextBox)(janela, "txtIdentificacao10").Text)
             Assert.AreEqual(77, Controle(Of NumericUpDown)(janela, "numEnderecoModbus").Value)
             Assert.AreEqual(7, Controle(Of ComboBox)(janela, "cmbControle2").SelectedIndex)

@@ -129,7 +129,8 @@ Public Class frmMonitorINNET
         a = txtIdentificacao1.Text & Space(8 - txtIdentificacao1.Text.Length)
         ' Each name is padded with spaces to exactly 8 characters, so the ten names total 80
         ' characters and name n starts at byte 2 + 8*(n-1). For example, "PUMP" becomes "PUMP
-        ' ". MaxLength 8 on the text boxes keeps the space count from going negative.
+        ' ". MaxLength 8 on the text boxes, and the cut in Button4_Click, keep the space count
+        ' from going negative.
         a = a & txtIdentificacao2.Text & Space(8 - txtIdentificacao2.Text.Length)
         a = a & txtIdentificacao3.Text & Space(8 - txtIdentificacao3.Text.Length)
         a = a & txtIdentificacao4.Text & Space(8 - txtIdentificacao4.Text.Length)
@@ -217,6 +218,11 @@ Public Class frmMonitorINNET
         StatusComm1.Visible = False
     End Sub
 
+    ''' <summary>A name as the file holds it: ';' and '\' get a '\' before them, which Button4_Click takes away.</summary>
+    Private Function EscapaSeparador(ByVal texto As String) As String
+        Return texto.Replace("\", "\\").Replace(";", "\;")
+    End Function
+
     Private Sub btnSalvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalvar.Click
         Dim a As String
         Dim fileToSave As String
@@ -229,20 +235,20 @@ Public Class frmMonitorINNET
 
         ' The file holds 25 fields separated by ";". The Modbus address sits at position 3,
         ' between the first and second names. The loader reads fields by position, so this order
-        ' must match it exactly.
+        ' must match it exactly. A ';' or '\' in a name is written with a '\' before it.
         a = cmbPortas.Text & ";" & _
             cmbBaudRate.Text & ";" & _
-            txtIdentificacao1.Text & ";" & _
+            EscapaSeparador(txtIdentificacao1.Text) & ";" & _
             numEnderecoModbus.Value & ";" & _
-            txtIdentificacao2.Text & ";" & _
-            txtIdentificacao3.Text & ";" & _
-            txtIdentificacao4.Text & ";" & _
-            txtIdentificacao5.Text & ";" & _
-            txtIdentificacao6.Text & ";" & _
-            txtIdentificacao7.Text & ";" & _
-            txtIdentificacao8.Text & ";" & _
-            txtIdentificacao9.Text & ";" & _
-            txtIdentificacao10.Text & ";" & _
+            EscapaSeparador(txtIdentificacao2.Text) & ";" & _
+            EscapaSeparador(txtIdentificacao3.Text) & ";" & _
+            EscapaSeparador(txtIdentificacao4.Text) & ";" & _
+            EscapaSeparador(txtIdentificacao5.Text) & ";" & _
+            EscapaSeparador(txtIdentificacao6.Text) & ";" & _
+            EscapaSeparador(txtIdentificacao7.Text) & ";" & _
+            EscapaSeparador(txtIdentificacao8.Text) & ";" & _
+            EscapaSeparador(txtIdentificacao9.Text) & ";" & _
+            EscapaSeparador(txtIdentificacao10.Text) & ";" & _
             cmbControle1.Text & ";" & _
             cmbControle2.Text & ";" & _
             cmbControle3.Text & ";" & _
@@ -271,10 +277,14 @@ Public Class frmMonitorINNET
 
         ' Open the file to read from.
         a = System.IO.File.ReadAllText(fileToOpen)
-        ' Fields are split only on ";". A name containing ";" shifts every later field by one.
+        ' Fields are split on ";". A ';' or '\' that btnSalvar_Click wrote with a '\' before it
+        ' belongs to the name.
         j = 0
         For i = 0 To a.Length - 1
-            If a(i) <> ";" Then
+            If a(i) = "\" AndAlso i + 1 < a.Length AndAlso (a(i + 1) = ";" OrElse a(i + 1) = "\") Then
+                i = i + 1
+                param(j) = param(j) & a(i)
+            ElseIf a(i) <> ";" Then
                 param(j) = param(j) & a(i)
             Else
                 j = j + 1
@@ -283,17 +293,18 @@ Public Class frmMonitorINNET
 
         cmbPortas.Text = param(0)
         cmbBaudRate.Text = param(1)
-        txtIdentificacao1.Text = param(2)
+        ' Names are cut to the 8 characters that typing allows, which btnEnviar_Click relies on.
+        txtIdentificacao1.Text = Mid(param(2), 1, 8)
         numEnderecoModbus.Value = param(3)
-        txtIdentificacao2.Text = param(4)
-        txtIdentificacao3.Text = param(5)
-        txtIdentificacao4.Text = param(6)
-        txtIdentificacao5.Text = param(7)
-        txtIdentificacao6.Text = param(8)
-        txtIdentificacao7.Text = param(9)
-        txtIdentificacao8.Text = param(10)
-        txtIdentificacao9.Text = param(11)
-        txtIdentificacao10.Text = param(12)
+        txtIdentificacao2.Text = Mid(param(4), 1, 8)
+        txtIdentificacao3.Text = Mid(param(5), 1, 8)
+        txtIdentificacao4.Text = Mid(param(6), 1, 8)
+        txtIdentificacao5.Text = Mid(param(7), 1, 8)
+        txtIdentificacao6.Text = Mid(param(8), 1, 8)
+        txtIdentificacao7.Text = Mid(param(9), 1, 8)
+        txtIdentificacao8.Text = Mid(param(10), 1, 8)
+        txtIdentificacao9.Text = Mid(param(11), 1, 8)
+        txtIdentificacao10.Text = Mid(param(12), 1, 8)
         ' Setting the text to a list item selects it, so the handlers above re-apply the threshold
         ' enable rule.
         cmbControle1.Text = param(13)
