@@ -31,7 +31,7 @@ Public Class TestesTelecomandoGSM
     End Sub
 
     <Test()>
-    Public Sub NumeroCurtoAvisaENaoEnvia()
+    Public Sub NumeroCurtoOuSemBandaAvisaENaoEnvia()
         Dim avisos() As String = {"Número SMS 1 inválido!", "Número SMS 2 inválido!", "Número SMS 3 inválido!", "Número da central de mensagens inválido!"}
         Using janela As Form = Abrir()
             For i As Integer = 0 To 3
@@ -41,6 +41,13 @@ Public Class TestesTelecomandoGSM
                 Assert.AreEqual({avisos(i)}, Mensagens)
                 Controle(Of MaskedTextBox)(janela, Numeros(i)).Text = "1198765430"
             Next
+
+            Controle(Of ComboBox)(janela, "cmbBandaOperacao").SelectedIndex = -1
+            Mensagens.Clear()
+            Assert.IsEmpty(Enviar(janela, "telecomando-gsm"))
+            Assert.AreEqual({"Selecione a banda de operação"}, Mensagens)
+            Controle(Of ComboBox)(janela, "cmbBandaOperacao").SelectedIndex = 0
+            Assert.AreEqual(1, Enviar(janela, "telecomando-gsm").Count)
         End Using
     End Sub
 

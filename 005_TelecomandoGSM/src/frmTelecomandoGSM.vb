@@ -69,6 +69,11 @@ Public Class frmTelecomandoGSM
             MsgBox("Selecione a porta serial para comunicação", MsgBoxStyle.Information, "Erro")
             Exit Sub
         End If
+        ' The band goes into the frame as its list index, so one must be chosen before the port opens.
+        If cmbBandaOperacao.SelectedIndex = -1 Then
+            MsgBox("Selecione a banda de operação", MsgBoxStyle.Information, "Erro")
+            Exit Sub
+        End If
 
         'Configura e abre a porta serial
         With ProtocoloSerial1
@@ -182,6 +187,11 @@ Public Class frmTelecomandoGSM
         StatusComm1.Visible = False
     End Sub
 
+    ''' <summary>A message as the file holds it: ';' and '\' get a '\' before them, which Button4_Click takes away.</summary>
+    Private Function EscapaSeparador(ByVal texto As String) As String
+        Return texto.Replace("\", "\\").Replace(";", "\;")
+    End Function
+
     Private Sub btnSalvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalvar.Click
         Dim conteudo As String
         Dim FilePath As String
@@ -191,15 +201,15 @@ Public Class frmTelecomandoGSM
             Exit Sub
         End If
         ' Fields are written in a fixed order that Button4_Click reads back by position, with
-        ' numbers 2 and 3 placed after the band index. A semicolon inside any message would split
-        ' it and shift every later field.
+        ' numbers 2 and 3 placed after the band index. A ';' or '\' inside a message is written
+        ' with a '\' before it, so that it is not read back as a separator.
         conteudo = cmbPortas.Text & ";" & cmbBaudRate.Text & ";" & mskCentromsg.Text & ";" & mskNumerosms1.Text & ";" & _
-                 txtMensagemE1.Text & ";" & txtMensagemE2.Text & ";" & txtMensagemE3.Text & ";" & _
-                 txtMensagemE4.Text & ";" & txtMensagemE5.Text & ";" & txtMensagemE6.Text & ";" & _
-                 txtMensagemE7.Text & ";" & txtMensagemE8.Text & ";" & txtMensagemS1.Text & ";" & _
-                 txtMensagemS2.Text & ";" & txtMensagemS3.Text & ";" & txtMensagemS4.Text & ";" & _
-                 txtMensagemS5.Text & ";" & txtMensagemS6.Text & ";" & txtMensagemS7.Text & ";" & _
-                 txtMensagemS8.Text & ";" & cmbBandaOperacao.SelectedIndex & ";" & mskNumerosms2.Text & ";" & _
+                 EscapaSeparador(txtMensagemE1.Text) & ";" & EscapaSeparador(txtMensagemE2.Text) & ";" & EscapaSeparador(txtMensagemE3.Text) & ";" & _
+                 EscapaSeparador(txtMensagemE4.Text) & ";" & EscapaSeparador(txtMensagemE5.Text) & ";" & EscapaSeparador(txtMensagemE6.Text) & ";" & _
+                 EscapaSeparador(txtMensagemE7.Text) & ";" & EscapaSeparador(txtMensagemE8.Text) & ";" & EscapaSeparador(txtMensagemS1.Text) & ";" & _
+                 EscapaSeparador(txtMensagemS2.Text) & ";" & EscapaSeparador(txtMensagemS3.Text) & ";" & EscapaSeparador(txtMensagemS4.Text) & ";" & _
+                 EscapaSeparador(txtMensagemS5.Text) & ";" & EscapaSeparador(txtMensagemS6.Text) & ";" & EscapaSeparador(txtMensagemS7.Text) & ";" & _
+                 EscapaSeparador(txtMensagemS8.Text) & ";" & cmbBandaOperacao.SelectedIndex & ";" & mskNumerosms2.Text & ";" & _
                  mskNumerosms3.Text & ";" & cmbNumeros1.SelectedIndex & ";" & _
                  cmbNumeros2.SelectedIndex & ";" & cmbNumeros3.SelectedIndex & ";" & _
                  cmbNumeros4.SelectedIndex & ";" & cmbNumeros5.SelectedIndex & ";" & _
@@ -220,9 +230,13 @@ Public Class frmTelecomandoGSM
             Exit Sub
         End If
         conteudo = File.ReadAllText(FilePath)
-        ' Each separator moves to the next slot. Slots the file does not reach stay Nothing.
+        ' Each separator moves to the next slot. Slots the file does not reach stay Nothing. A ';'
+        ' or '\' that btnSalvar_Click wrote with a '\' before it belongs to the message.
         For Count = 0 To conteudo.Length - 1
-            If conteudo(Count) <> ";" Then
+            If conteudo(Count) = "\" AndAlso Count + 1 < conteudo.Length AndAlso (conteudo(Count + 1) = ";" OrElse conteudo(Count + 1) = "\") Then
+                Count += 1
+                camposarquivo(Index) = camposarquivo(Index) & conteudo(Count)
+            ElseIf conteudo(Count) <> ";" Then
                 camposarquivo(Index) = camposarquivo(Index) & conteudo(Count)
             Else
                 Index += 1
@@ -232,22 +246,23 @@ Public Class frmTelecomandoGSM
         cmbBaudRate.Text = camposarquivo(1)
         mskCentromsg.Text = camposarquivo(2)
         mskNumerosms1.Text = camposarquivo(3)
-        txtMensagemE1.Text = camposarquivo(4)
-        txtMensagemE2.Text = camposarquivo(5)
-        txtMensagemE3.Text = camposarquivo(6)
-        txtMensagemE4.Text = camposarquivo(7)
-        txtMensagemE5.Text = camposarquivo(8)
-        txtMensagemE6.Text = camposarquivo(9)
-        txtMensagemE7.Text = camposarquivo(10)
-        txtMensagemE8.Text = camposarquivo(11)
-        txtMensagemS1.Text = camposarquivo(12)
-        txtMensagemS2.Text = camposarquivo(13)
-        txtMensagemS3.Text = camposarquivo(14)
-        txtMensagemS4.Text = camposarquivo(15)
-        txtMensagemS5.Text = camposarquivo(16)
-        txtMensagemS6.Text = camposarquivo(17)
-        txtMensagemS7.Text = camposarquivo(18)
-        txtMensagemS8.Text = camposarquivo(19)
+        ' Messages are cut to the 13 characters that typing allows, which btnEnviar_Click relies on.
+        txtMensagemE1.Text = Mid(camposarquivo(4), 1, 13)
+        txtMensagemE2.Text = Mid(camposarquivo(5), 1, 13)
+        txtMensagemE3.Text = Mid(camposarquivo(6), 1, 13)
+        txtMensagemE4.Text = Mid(camposarquivo(7), 1, 13)
+        txtMensagemE5.Text = Mid(camposarquivo(8), 1, 13)
+        txtMensagemE6.Text = Mid(camposarquivo(9), 1, 13)
+        txtMensagemE7.Text = Mid(camposarquivo(10), 1, 13)
+        txtMensagemE8.Text = Mid(camposarquivo(11), 1, 13)
+        txtMensagemS1.Text = Mid(camposarquivo(12), 1, 13)
+        txtMensagemS2.Text = Mid(camposarquivo(13), 1, 13)
+        txtMensagemS3.Text = Mid(camposarquivo(14), 1, 13)
+        txtMensagemS4.Text = Mid(camposarquivo(15), 1, 13)
+        txtMensagemS5.Text = Mid(camposarquivo(16), 1, 13)
+        txtMensagemS6.Text = Mid(camposarquivo(17), 1, 13)
+        txtMensagemS7.Text = Mid(camposarquivo(18), 1, 13)
+        txtMensagemS8.Text = Mid(camposarquivo(19), 1, 13)
         ' The text fields are converted to list indexes implicitly.
         cmbBandaOperacao.SelectedIndex = camposarquivo(20)
         mskNumerosms2.Text = camposarquivo(21)
