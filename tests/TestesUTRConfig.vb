@@ -156,7 +156,7 @@ Public Class TestesUTRConfig
         Using janela As Form = Abrir("GSM/GPRS")
             Valor(janela, "numEnderecoUnidade", 123)
             Controle(Of MaskedTextBox)(janela, "mskIP").Text = "192168000001"
-            Controle(Of TextBox)(janela, "txtMensagemGSM1").Text = "ALARME"
+            Controle(Of TextBox)(janela, "txtMensagemGSM1").Text = "ALARME;1\"
             Valor(janela, "numFEInnet2", 250)
             Indice(janela, "cmbControleInnet4", 7)
             Indice(janela, "cmbProtocoloConnFlex", 3)
@@ -172,7 +172,7 @@ Public Class TestesUTRConfig
             Assert.AreEqual("GSM/GPRS", Controle(Of ComboBox)(janela, "cmbTipoDeUTR").Text)
             Assert.AreEqual(123, Controle(Of NumericUpDown)(janela, "numEnderecoUnidade").Value)
             Assert.AreEqual("192168000001", Controle(Of MaskedTextBox)(janela, "mskIP").Text)
-            Assert.AreEqual("ALARME", Controle(Of TextBox)(janela, "txtMensagemGSM1").Text)
+            Assert.AreEqual("ALARME;1\", Controle(Of TextBox)(janela, "txtMensagemGSM1").Text)
             Assert.AreEqual(250, Controle(Of NumericUpDown)(janela, "numFEInnet2").Value)
             Assert.AreEqual(7, Controle(Of ComboBox)(janela, "cmbControleInnet4").SelectedIndex)
             Assert.IsFalse(Ligado(janela, "numLigaInnet4"))

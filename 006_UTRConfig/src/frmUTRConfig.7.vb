@@ -243,8 +243,8 @@ Partial Public Class frmUTRConfig
                     ' The mask text must hold twelve digits with no literal separators, because
                     ' each octet is read as three characters at offsets 0, 3, 6 and 9. This check
                     ' must run before SendFrameGSM: CByte there throws OverflowException on an
-                    ' octet above 255. A blank or partly filled octet makes CInt throw here
-                    ' instead.
+                    ' octet above 255. A blank or partly filled octet reads as zeros, since the
+                    ' prompt character is '0' and the text includes prompts.
                     If CInt(mskIP.Text.Substring(0, 3)) > 255 Or CInt(mskIP.Text.Substring(3, 3)) > 255 Or CInt(mskIP.Text.Substring(6, 3)) > 255 Or CInt(mskIP.Text.Substring(9, 3)) > 255 Then
                         MsgBox("Endereço IP inválido!", MsgBoxStyle.Information, "Erro")
                         mskIP.Focus()
@@ -493,7 +493,7 @@ Partial Public Class frmUTRConfig
         ' A For loop that runs to completion leaves k one past its end value. So k = 207 only when
         ' all 207 bytes went out without an error.
         If k = 207 Then
-            StatusComm1.CommSimular(205)
+            StatusComm1.CommSimular(206)
         End If
         ' This is reached on success and on failure alike, so the port opened in btnEnviar_Click
         ' is closed either way.

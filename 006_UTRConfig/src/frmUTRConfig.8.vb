@@ -277,12 +277,12 @@ Partial Public Class frmUTRConfig
         For Each currentControl As System.Windows.Forms.Control In listaGSMTeste
 
             ' Only these four exact types are written, compared by full type name, so subclasses
-            ' and other controls are skipped. A ';' inside a text field would split it into two
-            ' fields when the file is loaded.
+            ' and other controls are skipped. A ';' or '\' inside a text field is written with a
+            ' '\' before it, so that it is not read back as a separator.
             If currentControl.GetType.ToString = "System.Windows.Forms.TextBox" Then
                 Dim currentTextBox As System.Windows.Forms.TextBox
                 currentTextBox = currentControl
-                strTeste = strTeste + ";" + currentTextBox.Text
+                strTeste = strTeste + ";" + currentTextBox.Text.Replace("\", "\\").Replace(";", "\;")
             ElseIf currentControl.GetType.ToString = "System.Windows.Forms.MaskedTextBox" Then
                 Dim currentTextBox As System.Windows.Forms.MaskedTextBox
                 currentTextBox = currentControl
@@ -336,8 +336,12 @@ Partial Public Class frmUTRConfig
         allText = File.ReadAllText(strPath)
 
         ' Splits on ';' one character at a time. An empty field leaves its array slot unassigned.
+        ' A ';' or '\' that btnSalvar_Click wrote with a '\' before it belongs to the text.
         For c = 0 To allText.Length - 1 Step 1
-            If allText(c) <> ";" Then
+            If allText(c) = "\" AndAlso c + 1 < allText.Length AndAlso (allText(c + 1) = ";" OrElse allText(c + 1) = "\") Then
+                c += 1
+                arrayAllText(listNumber) = arrayAllText(listNumber) + allText(c)
+            ElseIf allText(c) <> ";" Then
                 arrayAllText(listNumber) = arrayAllText(listNumber) + allText(c)
             Else
                 listNumber += 1
@@ -389,7 +393,8 @@ Partial Public Class frmUTRConfig
             If currentControl.GetType.ToString = "System.Windows.Forms.TextBox" Then
                 Dim currentTextBox As System.Windows.Forms.TextBox
                 currentTextBox = currentControl
-                currentTextBox.Text = arrayAllText(listNumber)
+                ' Cut to MaxLength, as typing is, so that the senders' padding never goes negative.
+                currentTextBox.Text = Mid(arrayAllText(listNumber), 1, currentTextBox.MaxLength)
                 listNumber = listNumber + 1
             ElseIf currentControl.GetType.ToString = "System.Windows.Forms.MaskedTextBox" Then
                 Dim currentTextBox As System.Windows.Forms.MaskedTextBox
