@@ -81,7 +81,7 @@ Partial Class frmMonitorINNET
         Me.StatusComm1 = New StatusComm.StatusComm
         Me.ProtocoloSerial1 = New ControleSerial.ProtocoloSerial
         Me.btnSalvar = New System.Windows.Forms.Button
-        Me.Button4 = New System.Windows.Forms.Button
+        Me.btnAbrir = New System.Windows.Forms.Button
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
@@ -719,19 +719,19 @@ Partial Class frmMonitorINNET
         Me.btnSalvar.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.btnSalvar.UseVisualStyleBackColor = False
         '
-        'Button4
+        'btnAbrir
         '
-        Me.Button4.BackColor = System.Drawing.Color.White
-        Me.Button4.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button4.ImageIndex = 2
-        Me.Button4.ImageList = Me.ImageList1
-        Me.Button4.Location = New System.Drawing.Point(13, 6)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(86, 51)
-        Me.Button4.TabIndex = 32
-        Me.Button4.Text = "Abrir "
-        Me.Button4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Button4.UseVisualStyleBackColor = False
+        Me.btnAbrir.BackColor = System.Drawing.Color.White
+        Me.btnAbrir.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnAbrir.ImageIndex = 2
+        Me.btnAbrir.ImageList = Me.ImageList1
+        Me.btnAbrir.Location = New System.Drawing.Point(13, 6)
+        Me.btnAbrir.Name = "btnAbrir"
+        Me.btnAbrir.Size = New System.Drawing.Size(86, 51)
+        Me.btnAbrir.TabIndex = 32
+        Me.btnAbrir.Text = "Abrir "
+        Me.btnAbrir.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnAbrir.UseVisualStyleBackColor = False
         '
         'SaveFileDialog1
         '
@@ -781,7 +781,7 @@ Partial Class frmMonitorINNET
         Me.Controls.Add(Me.btnExit)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.btnSalvar)
-        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.btnAbrir)
         Me.Controls.Add(Me.StatusComm1)
         Me.Controls.Add(Me.ProtocoloSerial1)
         Me.Controls.Add(Me.btnEnviar)
@@ -876,7 +876,7 @@ Partial Class frmMonitorINNET
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents numEnderecoModbus As System.Windows.Forms.NumericUpDown
     Friend WithEvents btnSalvar As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents btnAbrir As System.Windows.Forms.Button
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox

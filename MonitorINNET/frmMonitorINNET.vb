@@ -129,7 +129,7 @@ Public Class frmMonitorINNET
         a = txtIdentificacao1.Text & Space(8 - txtIdentificacao1.Text.Length)
         ' Each name is padded with spaces to exactly 8 characters, so the ten names total 80
         ' characters and name n starts at byte 2 + 8*(n-1). For example, "PUMP" becomes "PUMP
-        ' ". MaxLength 8 on the text boxes, and the cut in Button4_Click, keep the space count
+        ' ". MaxLength 8 on the text boxes, and the cut in btnAbrir_Click, keep the space count
         ' from going negative.
         a = a & txtIdentificacao2.Text & Space(8 - txtIdentificacao2.Text.Length)
         a = a & txtIdentificacao3.Text & Space(8 - txtIdentificacao3.Text.Length)
@@ -218,7 +218,7 @@ Public Class frmMonitorINNET
         StatusComm1.Visible = False
     End Sub
 
-    ''' <summary>A name as the file holds it: ';' and '\' get a '\' before them, which Button4_Click takes away.</summary>
+    ''' <summary>A name as the file holds it: ';' and '\' get a '\' before them, which btnAbrir_Click takes away.</summary>
     Private Function EscapaSeparador(ByVal texto As String) As String
         Return texto.Replace("\", "\\").Replace(";", "\;")
     End Function
@@ -266,7 +266,7 @@ Public Class frmMonitorINNET
         System.IO.File.WriteAllText(fileToSave, a)
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub btnAbrir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbrir.Click
         Dim i As Integer, j As Integer, a As String, fileToOpen As String, param(85) As String
 
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then

@@ -28,8 +28,8 @@ Partial Class frmStartup
         Me.lnkUTR = New System.Windows.Forms.LinkLabel
         Me.lnkTelecomando = New System.Windows.Forms.LinkLabel
         Me.lnkMonitorInnet = New System.Windows.Forms.LinkLabel
-        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel
-        Me.LinkLabel2 = New System.Windows.Forms.LinkLabel
+        Me.lnkSair = New System.Windows.Forms.LinkLabel
+        Me.lnkModemGPRS = New System.Windows.Forms.LinkLabel
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Label1 = New System.Windows.Forms.Label
         CType(Me.pctRadioModem, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -142,40 +142,40 @@ Partial Class frmStartup
         Me.lnkMonitorInnet.UseCompatibleTextRendering = True
         Me.lnkMonitorInnet.VisitedLinkColor = System.Drawing.Color.Navy
         '
-        'LinkLabel1
+        'lnkSair
         '
-        Me.LinkLabel1.ActiveLinkColor = System.Drawing.Color.Orange
-        Me.LinkLabel1.AutoSize = True
-        Me.LinkLabel1.BackColor = System.Drawing.Color.Transparent
-        Me.LinkLabel1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.LinkLabel1.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LinkLabel1.LinkColor = System.Drawing.Color.Gainsboro
-        Me.LinkLabel1.Location = New System.Drawing.Point(749, 537)
-        Me.LinkLabel1.Name = "LinkLabel1"
-        Me.LinkLabel1.Size = New System.Drawing.Size(33, 23)
-        Me.LinkLabel1.TabIndex = 7
-        Me.LinkLabel1.TabStop = True
-        Me.LinkLabel1.Text = "Sair"
-        Me.LinkLabel1.UseCompatibleTextRendering = True
-        Me.LinkLabel1.VisitedLinkColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.lnkSair.ActiveLinkColor = System.Drawing.Color.Orange
+        Me.lnkSair.AutoSize = True
+        Me.lnkSair.BackColor = System.Drawing.Color.Transparent
+        Me.lnkSair.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lnkSair.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lnkSair.LinkColor = System.Drawing.Color.Gainsboro
+        Me.lnkSair.Location = New System.Drawing.Point(749, 537)
+        Me.lnkSair.Name = "lnkSair"
+        Me.lnkSair.Size = New System.Drawing.Size(33, 23)
+        Me.lnkSair.TabIndex = 7
+        Me.lnkSair.TabStop = True
+        Me.lnkSair.Text = "Sair"
+        Me.lnkSair.UseCompatibleTextRendering = True
+        Me.lnkSair.VisitedLinkColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         '
-        'LinkLabel2
+        'lnkModemGPRS
         '
-        Me.LinkLabel2.ActiveLinkColor = System.Drawing.Color.Orange
-        Me.LinkLabel2.AutoSize = True
-        Me.LinkLabel2.BackColor = System.Drawing.Color.Transparent
-        Me.LinkLabel2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.LinkLabel2.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LinkLabel2.ForeColor = System.Drawing.Color.Blue
-        Me.LinkLabel2.LinkColor = System.Drawing.Color.Gainsboro
-        Me.LinkLabel2.Location = New System.Drawing.Point(72, 321)
-        Me.LinkLabel2.Name = "LinkLabel2"
-        Me.LinkLabel2.Size = New System.Drawing.Size(299, 28)
-        Me.LinkLabel2.TabIndex = 8
-        Me.LinkLabel2.TabStop = True
-        Me.LinkLabel2.Text = "Modem Programável GSM/GPRS"
-        Me.LinkLabel2.UseCompatibleTextRendering = True
-        Me.LinkLabel2.VisitedLinkColor = System.Drawing.Color.Navy
+        Me.lnkModemGPRS.ActiveLinkColor = System.Drawing.Color.Orange
+        Me.lnkModemGPRS.AutoSize = True
+        Me.lnkModemGPRS.BackColor = System.Drawing.Color.Transparent
+        Me.lnkModemGPRS.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lnkModemGPRS.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lnkModemGPRS.ForeColor = System.Drawing.Color.Blue
+        Me.lnkModemGPRS.LinkColor = System.Drawing.Color.Gainsboro
+        Me.lnkModemGPRS.Location = New System.Drawing.Point(72, 321)
+        Me.lnkModemGPRS.Name = "lnkModemGPRS"
+        Me.lnkModemGPRS.Size = New System.Drawing.Size(299, 28)
+        Me.lnkModemGPRS.TabIndex = 8
+        Me.lnkModemGPRS.TabStop = True
+        Me.lnkModemGPRS.Text = "Modem Programável GSM/GPRS"
+        Me.lnkModemGPRS.UseCompatibleTextRendering = True
+        Me.lnkModemGPRS.VisitedLinkColor = System.Drawing.Color.Navy
         '
         'Timer1
         '
@@ -201,8 +201,8 @@ Partial Class frmStartup
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(794, 569)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.LinkLabel2)
-        Me.Controls.Add(Me.LinkLabel1)
+        Me.Controls.Add(Me.lnkModemGPRS)
+        Me.Controls.Add(Me.lnkSair)
         Me.Controls.Add(Me.lnkMonitorInnet)
         Me.Controls.Add(Me.lnkTelecomando)
         Me.Controls.Add(Me.lnkUTR)
@@ -230,8 +230,8 @@ Partial Class frmStartup
     Friend WithEvents lnkUTR As System.Windows.Forms.LinkLabel
     Friend WithEvents lnkTelecomando As System.Windows.Forms.LinkLabel
     Friend WithEvents lnkMonitorInnet As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkSair As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkModemGPRS As System.Windows.Forms.LinkLabel
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Label1 As System.Windows.Forms.Label
 

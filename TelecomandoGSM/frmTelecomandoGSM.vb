@@ -187,7 +187,7 @@ Public Class frmTelecomandoGSM
         StatusComm1.Visible = False
     End Sub
 
-    ''' <summary>A message as the file holds it: ';' and '\' get a '\' before them, which Button4_Click takes away.</summary>
+    ''' <summary>A message as the file holds it: ';' and '\' get a '\' before them, which btnAbrir_Click takes away.</summary>
     Private Function EscapaSeparador(ByVal texto As String) As String
         Return texto.Replace("\", "\\").Replace(";", "\;")
     End Function
@@ -200,7 +200,7 @@ Public Class frmTelecomandoGSM
         Else
             Exit Sub
         End If
-        ' Fields are written in a fixed order that Button4_Click reads back by position, with
+        ' Fields are written in a fixed order that btnAbrir_Click reads back by position, with
         ' numbers 2 and 3 placed after the band index. A ';' or '\' inside a message is written
         ' with a '\' before it, so that it is not read back as a separator.
         conteudo = cmbPortas.Text & ";" & cmbBaudRate.Text & ";" & mskCentromsg.Text & ";" & mskNumerosms1.Text & ";" & _
@@ -219,7 +219,7 @@ Public Class frmTelecomandoGSM
         File.WriteAllText(FilePath, conteudo)
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub btnAbrir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbrir.Click
         Dim FilePath As String
         Dim conteudo As String
         Dim Count, Index As Int32

@@ -210,7 +210,7 @@ Public Class frmSpreadSpectrum
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbrir.Click
+    Private Sub btnAbrir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbrir.Click
 
         Dim File, Read As String
         Dim cont, str As Integer

@@ -90,7 +90,7 @@ Public Class TestesMonitorINNET
             Controle(Of NumericUpDown)(janela, "numEnderecoModbus").Value = 1
             Saida(janela, 2, 0, 5, 5)
             Saida(janela, 4, 0, 5, 5)
-            Clicar(janela, "Button4")
+            Clicar(janela, "btnAbrir")
 
             Assert.AreEqual("19200", Controle(Of ComboBox)(janela, "cmbBaudRate").Text)
             Assert.AreEqual("PRI;MEI\", Controle(Of TextBox)(janela, "txtIdentificacao1").Text)

@@ -26,7 +26,7 @@ Public Class TestesStartup
     Public Sub CadaLinkIniciaSuaFerramentaEOMenuVoltaQuandoElaTermina()
         Dim casos As New Dictionary(Of String, String) From {
             {"lnkRadioModem", "RadioModem.exe"}, {"lnkUTR", "utrconfig.exe"}, {"lnkTelecomando", "telecomandogsm.exe"},
-            {"lnkMonitorInnet", "monitorinnet.exe"}, {"LinkLabel2", "modemgsmgprs.exe"}}
+            {"lnkMonitorInnet", "monitorinnet.exe"}, {"lnkModemGPRS", "modemgsmgprs.exe"}}
         Using menu As New Startup.frmStartup
             menu.Show()
             For Each caso In casos
@@ -73,7 +73,7 @@ Public Class TestesStartup
     Public Sub SairFechaOMenu()
         Dim menu As New Startup.frmStartup
         menu.Show()
-        Dim sair As LinkLabel = Controle(Of LinkLabel)(menu, "LinkLabel1")
+        Dim sair As LinkLabel = Controle(Of LinkLabel)(menu, "lnkSair")
         Disparar(sair, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(sair.Links(0)))
         Assert.IsTrue(menu.IsDisposed)
     End Sub

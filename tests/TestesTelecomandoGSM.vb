@@ -66,7 +66,7 @@ Public Class TestesTelecomandoGSM
             Controle(Of TextBox)(janela, "txtMensagemS1").Text = ""
             Controle(Of ComboBox)(janela, "cmbBandaOperacao").SelectedIndex = 0
             Controle(Of ComboBox)(janela, "cmbNumeros5").SelectedIndex = 0
-            Clicar(janela, "Button4")
+            Clicar(janela, "btnAbrir")
 
             For i As Integer = 0 To 3
                 Assert.AreEqual("119876543" & i, Controle(Of MaskedTextBox)(janela, Numeros(i)).Text)
