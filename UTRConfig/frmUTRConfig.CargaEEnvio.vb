@@ -9,7 +9,7 @@ Partial Public Class frmUTRConfig
     Inherits System.Windows.Forms.Form
 
 #Region " Eventos do Formmulario"
-    Private Sub frmPrincipal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmUTRConfig_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CarregaPortas()
         tabInnet.Visible = True
         tabGSM.Visible = False
@@ -148,7 +148,7 @@ Partial Public Class frmUTRConfig
     ''' disable the on/off limits. SendFrameInnet zeroes the limits by index (above 4), not by this
     ''' text test, so both rules depend on the combo's item list.
     ''' </summary>
-    Private Sub cmbControle1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet1.SelectedIndexChanged
+    Private Sub cmbControleInnet1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet1.SelectedIndexChanged
         If String.Compare(cmbControleInnet1.Text, 0, "ED", 0, 2) = 0 Then
             numDesliga1.Enabled = False
             numLigaInnet1.Enabled = False
@@ -157,7 +157,7 @@ Partial Public Class frmUTRConfig
             numLigaInnet1.Enabled = True
         End If
     End Sub
-    Private Sub cmbControle2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet2.SelectedIndexChanged
+    Private Sub cmbControleInnet2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet2.SelectedIndexChanged
         If String.Compare(cmbControleInnet2.Text, 0, "ED", 0, 2) = 0 Then
             numDesliga2.Enabled = False
             numLigaInnet2.Enabled = False
@@ -166,7 +166,7 @@ Partial Public Class frmUTRConfig
             numLigaInnet2.Enabled = True
         End If
     End Sub
-    Private Sub cmbControle3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet3.SelectedIndexChanged
+    Private Sub cmbControleInnet3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet3.SelectedIndexChanged
         If String.Compare(cmbControleInnet3.Text, 0, "ED", 0, 2) = 0 Then
             numDesliga3.Enabled = False
             numLigaInnet3.Enabled = False
@@ -175,7 +175,7 @@ Partial Public Class frmUTRConfig
             numLigaInnet3.Enabled = True
         End If
     End Sub
-    Private Sub cmbControle4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet4.SelectedIndexChanged
+    Private Sub cmbControleInnet4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet4.SelectedIndexChanged
         If String.Compare(cmbControleInnet4.Text, 0, "ED", 0, 2) = 0 Then
             numDesliga4.Enabled = False
             numLigaInnet4.Enabled = False
@@ -184,7 +184,7 @@ Partial Public Class frmUTRConfig
             numLigaInnet4.Enabled = True
         End If
     End Sub
-    Private Sub cmbControle5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet5.SelectedIndexChanged
+    Private Sub cmbControleInnet5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet5.SelectedIndexChanged
         If String.Compare(cmbControleInnet5.Text, 0, "ED", 0, 2) = 0 Then
             numDesliga5.Enabled = False
             numLigaInnet5.Enabled = False
@@ -193,7 +193,7 @@ Partial Public Class frmUTRConfig
             numLigaInnet5.Enabled = True
         End If
     End Sub
-    Private Sub cmbControle6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet6.SelectedIndexChanged
+    Private Sub cmbControleInnet6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet6.SelectedIndexChanged
         If String.Compare(cmbControleInnet6.Text, 0, "ED", 0, 2) = 0 Then
             numDesliga6.Enabled = False
             numLigaInnet6.Enabled = False
@@ -202,7 +202,7 @@ Partial Public Class frmUTRConfig
             numLigaInnet6.Enabled = True
         End If
     End Sub
-    Private Sub cmbControle7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet7.SelectedIndexChanged
+    Private Sub cmbControleInnet7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet7.SelectedIndexChanged
         If String.Compare(cmbControleInnet7.Text, 0, "ED", 0, 2) = 0 Then
             numDesliga7.Enabled = False
             numLigaInnet7.Enabled = False
@@ -211,7 +211,7 @@ Partial Public Class frmUTRConfig
             numLigaInnet7.Enabled = True
         End If
     End Sub
-    Private Sub cmbControle8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet8.SelectedIndexChanged
+    Private Sub cmbControleInnet8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbControleInnet8.SelectedIndexChanged
         If String.Compare(cmbControleInnet8.Text, 0, "ED", 0, 2) = 0 Then
             numDesliga8.Enabled = False
             numLigaInnet8.Enabled = False

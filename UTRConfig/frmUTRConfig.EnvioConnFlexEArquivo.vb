@@ -555,7 +555,7 @@ Partial Public Class frmUTRConfig
         HabilitaSetPoitGSM()
     End Sub
 
-    Private Sub cmbTipoDeControleGSM1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbTipoDeControleEntradaGSM1.SelectedIndexChanged
+    Private Sub cmbTipoDeControleEntradaGSM1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbTipoDeControleEntradaGSM1.SelectedIndexChanged
         If (cmbTipoDeControleEntradaGSM1.Text = "Status") Then
             numLitrosPorPulsoGSM1.Enabled = False
             numNumeroDePulsosGSM1.Enabled = False

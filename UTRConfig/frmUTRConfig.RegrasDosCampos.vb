@@ -91,11 +91,7 @@ Partial Public Class frmUTRConfig
 
     End Sub
 
-    ''' <summary>
-    ''' This handler is wired to cmbTipoDeControleConnFlex3 through its Handles clause, despite the
-    ''' method name. Renaming the method does not affect the wiring.
-    ''' </summary>
-    Private Sub cmbTipoDeControleFlex3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoDeControleConnFlex3.SelectedIndexChanged
+    Private Sub cmbTipoDeControleConnFlex3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTipoDeControleConnFlex3.SelectedIndexChanged
         If cmbTipoDeControleConnFlex3.Text = "ON-OFF" Then
             cmbVariavelControleConnFlex3.Enabled = True
         Else
