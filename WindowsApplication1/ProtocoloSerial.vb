@@ -242,7 +242,7 @@ erro:
         ' The reply is expected to echo the address and the length. Because SendFrame stops one
         ' byte short, the third byte, the last data byte, is never checked.
         FrameRead(0) = Add
-        FrameRead(1) = CType(Data.Length, Byte)
+        FrameRead(1) = Data.Length
         FrameRead(2) = Data(Data.Length - 1)
 
         E2pRead = False
@@ -301,7 +301,7 @@ erro:
         Dim FrameSend(5) As Byte
         Dim FrameReceive(3) As Byte
         Dim FrameRead() As Byte
-        Dim Return_ As Boolean
+        Dim Retorno As Boolean
 
         FrameSend(0) = 65
         FrameSend(1) = 84
@@ -317,14 +317,14 @@ erro:
         FrameReceive(2) = 79
         FrameReceive(3) = 77
 
-        Return_ = True
+        Retorno = True
         E2pRead = False
         FrameRead = SendFrame(FrameSend, FrameReceive)
         If FrameRead(0) = 255 Then
-            Return_ = False
+            Retorno = False
         End If
 
-        Return Return_
+        Return Retorno
     End Function
 
     ''' <summary>This function is used to exit the mode of serial commands. After you have left the mode of serial commands the user can communicate with it.</summary>
@@ -333,7 +333,7 @@ erro:
         Dim FrameSend(4) As Byte
         Dim FrameReceive(3) As Byte
         Dim FrameRead() As Byte
-        Dim Return_ As Boolean
+        Dim Retorno As Boolean
 
         FrameSend(0) = 204
         FrameSend(1) = 65
@@ -346,14 +346,14 @@ erro:
         FrameReceive(2) = 65
         FrameReceive(3) = 84
 
-        Return_ = True
+        Retorno = True
         E2pRead = False
         FrameRead = SendFrame(FrameSend, FrameReceive)
         If FrameRead(0) = 255 Then
-            Return_ = False
+            Retorno = False
         End If
 
-        Return Return_
+        Return Retorno
     End Function
 
     Public Sub Write_Baud_Rate(ByVal Baud As String)
@@ -570,10 +570,8 @@ erro:
     Public Function Read_API_Control_Rts_FullD() As Leitura
         Dim Retorno As New Leitura
         Dim Dados(1) As Byte
-        ' A Boolean True converted to Byte is not 1, so the checks below bring each flag to 0 or
-        ' 1.
-        Dados(0) = CBool(bufferRX(APIControl) And 4)
-        Dados(1) = CBool(bufferRX(APIControl) And 2)
+        Dados(0) = bufferRX(APIControl) And 4
+        Dados(1) = bufferRX(APIControl) And 2
         If Dados(0) > 0 Then
             Dados(0) = 1
         End If
@@ -849,7 +847,7 @@ erro:
             Next
         End If
 
-        Return CType(Retorno, Boolean)
+        Return Retorno
     End Function
 
     ''' <summary>
