@@ -346,7 +346,6 @@ Public Class frmModemGPRS
 
     Private Sub btnSalvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalvar.Click
         Dim ListObjects As New Collection
-        Dim ListTextBox, ListCombobox, ListNumericUpDown, ListMaskedTextBox As New Collection
         Dim TXT As TextBox
         Dim MskTXT As MaskedTextBox
         Dim CBX As ComboBox

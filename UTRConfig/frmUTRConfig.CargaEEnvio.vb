@@ -272,7 +272,6 @@ Partial Public Class frmUTRConfig
         Dim txdata(206) As Byte
         Dim str As String
         Dim digito(0) As Byte
-        Dim rxdata(1) As Byte
         Dim txdatar(0) As Byte
         StatusComm1.ValorFinal = 206
         txdata(0) = 202
@@ -506,7 +505,6 @@ Partial Public Class frmUTRConfig
         ' 170.
         Dim txdata(49) As Byte
         Dim digito(0) As Byte
-        Dim rxdata(1) As Byte
         Dim txdatar(0) As Byte
         StatusComm1.ValorFinal = 49
 

@@ -14,7 +14,6 @@ Partial Public Class frmUTRConfig
         Dim ParameterData(0) As Byte
         Dim ValueLoop As Integer
         Dim ResultRecFrame(0) As Byte
-        Dim ReceivedData(1) As Byte
         ' Matches the last frame index, which is also the value passed to CommSimular when the
         ' whole frame has gone out.
         StatusComm1.ValorFinal = 73
@@ -220,11 +219,7 @@ Partial Public Class frmUTRConfig
     Private Sub btnSalvar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSalvar.Click
 
         Dim strTeste As String
-        Dim listaRowsSalvar As New Collection
-        Dim listaRowsDirigentes As New Collection
-        Dim listaRowsAlarmes As New Collection
         Dim listaGSMTeste As New Collection
-        Dim listaRowsResultado As New Collection
         Dim strPath As String
 
         If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
