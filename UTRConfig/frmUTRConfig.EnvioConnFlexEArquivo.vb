@@ -218,8 +218,8 @@ Partial Public Class frmUTRConfig
     ''' </summary>
     Private Sub btnSalvar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSalvar.Click
 
-        Dim strTeste As String
-        Dim listaGSMTeste As New Collection
+        Dim strConteudo As String
+        Dim listaControlesSerial As New Collection
         Dim strPath As String
 
         If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
@@ -231,16 +231,16 @@ Partial Public Class frmUTRConfig
         ' This gathering order must match btnAbrir_Click exactly. Adding, removing or reordering a
         ' control shifts every later value in files saved before the change.
         For Each CurrentControl As System.Windows.Forms.Control In grpConfiguracoesPC.Controls
-            listaGSMTeste.Add(CurrentControl)
+            listaControlesSerial.Add(CurrentControl)
             Debug.Print(CurrentControl.Name)
         Next
         For Each CurrentControl As System.Windows.Forms.Control In grpConfigUTR.Controls
-            listaGSMTeste.Add(CurrentControl)
+            listaControlesSerial.Add(CurrentControl)
             Debug.Print(CurrentControl.Name)
         Next
 
         For Each CurrentControl As System.Windows.Forms.Control In grpSaidasAnalogicas.Controls
-            listaGSMTeste.Add(CurrentControl)
+            listaControlesSerial.Add(CurrentControl)
             Debug.Print(CurrentControl.Name)
         Next
 
@@ -250,14 +250,14 @@ Partial Public Class frmUTRConfig
         For Each ctr As System.Windows.Forms.Control In tabGSM.Controls
 
             For Each CurrentControl As System.Windows.Forms.Control In ctr.Controls
-                listaGSMTeste.Add(CurrentControl)
+                listaControlesSerial.Add(CurrentControl)
             Next
         Next
 
         For Each ctr As System.Windows.Forms.Control In tabInnet.Controls
 
             For Each CurrentControl As System.Windows.Forms.Control In ctr.Controls
-                listaGSMTeste.Add(CurrentControl)
+                listaControlesSerial.Add(CurrentControl)
             Next
         Next
 
@@ -265,11 +265,11 @@ Partial Public Class frmUTRConfig
         For Each ctr As System.Windows.Forms.Control In tabConnflex.Controls
 
             For Each CurrentControl As System.Windows.Forms.Control In ctr.Controls
-                listaGSMTeste.Add(CurrentControl)
+                listaControlesSerial.Add(CurrentControl)
             Next
         Next
 
-        For Each currentControl As System.Windows.Forms.Control In listaGSMTeste
+        For Each currentControl As System.Windows.Forms.Control In listaControlesSerial
 
             ' Only these four exact types are written, compared by full type name, so subclasses
             ' and other controls are skipped. A ';' or '\' inside a text field is written with a
@@ -277,30 +277,30 @@ Partial Public Class frmUTRConfig
             If currentControl.GetType.ToString = "System.Windows.Forms.TextBox" Then
                 Dim currentTextBox As System.Windows.Forms.TextBox
                 currentTextBox = currentControl
-                strTeste = strTeste + ";" + currentTextBox.Text.Replace("\", "\\").Replace(";", "\;")
+                strConteudo = strConteudo + ";" + currentTextBox.Text.Replace("\", "\\").Replace(";", "\;")
             ElseIf currentControl.GetType.ToString = "System.Windows.Forms.MaskedTextBox" Then
                 Dim currentTextBox As System.Windows.Forms.MaskedTextBox
                 currentTextBox = currentControl
-                strTeste = strTeste + ";" + currentTextBox.Text
+                strConteudo = strConteudo + ";" + currentTextBox.Text
             ElseIf currentControl.GetType.ToString = "System.Windows.Forms.ComboBox" Then
                 Dim currentComboBox As System.Windows.Forms.ComboBox
                 currentComboBox = currentControl
                 ' The combo box index is stored, not its text, so reordering the items changes
                 ' what a saved file selects.
-                strTeste = strTeste + ";" + CStr(currentComboBox.SelectedIndex)
+                strConteudo = strConteudo + ";" + CStr(currentComboBox.SelectedIndex)
             ElseIf currentControl.GetType.ToString = "System.Windows.Forms.NumericUpDown" Then
                 Dim currentNumericUpDown As System.Windows.Forms.NumericUpDown
                 currentNumericUpDown = currentControl
 
-                strTeste = strTeste + ";" + CStr(currentNumericUpDown.Value)
+                strConteudo = strConteudo + ";" + CStr(currentNumericUpDown.Value)
             End If
 
         Next
         ' Drops the separator that was added before the first value.
-        strTeste = strTeste.Remove(0, 1)
-        Debug.Print(strTeste)
+        strConteudo = strConteudo.Remove(0, 1)
+        Debug.Print(strConteudo)
         ' An existing file at this path is replaced.
-        File.WriteAllText(strPath, strTeste)
+        File.WriteAllText(strPath, strConteudo)
 
 
     End Sub
